@@ -1,0 +1,340 @@
+Option Strict Off
+Option Explicit On
+
+Imports NationalInstruments.UI.WindowsForms
+Imports Microsoft.VisualBasic
+Imports System
+
+Partial Friend Class CO2calcMain
+	Inherits System.Windows.Forms.Form
+
+#Region "DBFWriter Routine"
+    Private Sub mnu4ShapeFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu4ShapeFile.Click
+        Dim SHP As Short, SHX As Short, DBFNum As Short, SourceFileName As String, MyDialog As System.Windows.Forms.OpenFileDialog
+        Dim Yes As Short, strLoad As String, strOut As String, MyDialog2 As System.Windows.Forms.SaveFileDialog, Success As Boolean
+        ' Starting at -1 makes the first written record 0, so Frecno + 1 is always the number of
+        ' rows that reached the write. For example, three good rows leave Frecno at 2, and the
+        ' tail receives 3.
+        Dim Frecno As Long = -1
+        Dim CenterY As Double, CenterX As Double, Xmax As Double, Xmin As Double, Ymin As Double, Ymax As Double
+        Dim TimeSt As String, Counter1 As Short, counter As Short
+        Dim MyBox As Short, NRec As Integer, SampleRecs As varsCO2App.DBFField(), outTXT As Short
+        Dim SampNum As Integer
+        ' Open shapefile header record types.
+        Dim SampHeadRec As New varsCO2App.DBFHeader
+        SampleRecs = Nothing
+        Try
+            SourceFileName = ""
+            MyDialog = CDFormatOpen
+            With MyDialog
+                .Title = "CO2calc Processed File"
+                .Filter = "Text File (*.txt)|*.txt"
+                .FilterIndex = 1
+                .ShowDialog()
+                SourceFileName = .FileName
+            End With
+            ' An empty name means nothing was chosen, so the routine stops before any output file
+            ' is created.
+            If SourceFileName = "" Then Exit Sub
+            Yes = 1
+            strLoad = ParseFile(SourceFileName, Yes)
+            Yes = 3
+            strOut = ParseFile(SourceFileName, Yes)
+            ' The default shapefile name is built from two parts of the source path, with a .shp
+            ' extension.
+            strOut = strLoad & strOut & ".shp"
+            MyDialog2 = SaveFileDlg
+            With MyDialog2
+                .Title = "Shapefile"
+                .Filter = "Shapefile (*.shp)|*.shp"
+                .FilterIndex = 1
+                .FileName = strOut
+                .ShowDialog()
+                strOut = .FileName
+            End With
+            SampleRecs = Nothing
+            Success = InitFields("CO2", SampleRecs)
+            WriteShapeHeads("", strOut, SHP, SHX, DBFNum, SampHeadRec, SampleRecs, 46)
+            ' Forty-six fields fill indices 0 to 45: four identifiers (0-3), 37 computed values
+            ' (4-40), four flux values (41-44) and the comment (45). This count must match the 46
+            ' passed to WriteShapeHeads.
+            For Counter1 = 0 To 45
+                SampleRecs(Counter1).Value = ""
+            Next
+            outTXT = FreeFile()
+            FileOpen(outTXT, SourceFileName, OpenMode.Input)
+            ' Consumes the first line, the column header, so that Input starts on the data rows.
+            TimeSt = LineInput(outTXT)
+            ' The starting extremes lie far outside any latitude or longitude, so the first sample
+            ' sets all four bounds.
+            Ymin = 9.9999999999E+9
+            Ymax = -9.9999999999E+9
+            Xmin = 9.9999999999E+9
+            Xmax = -9.9999999999E+9
+            ' The center stays 0 and is passed to WriteShapeTails unchanged.
+            CenterX = 0.0
+            CenterY = 0.0
+            ' -----------------------------------------------------------------------
+            ' Main part of the routine fills the DBF file, and stores the lat/lon
+            ' coordinates for the actual shapefile part.  Uses a do loop to read
+            ' the values from the output ASCII file, since the output spreadsheet file
+            ' does not have a single field seperator, in order to properly read it, the
+            ' INPUT statement is used.
+            ' -----------------------------------------------------------------------
+            Dim DummyV As String = ""
+            Do While Not EOF(outTXT)
+                ' A row that fails to parse is dropped without a message. If it fails before
+                ' Frecno is incremented, it is not counted either. Field values that were not
+                ' overwritten keep the previous row's contents.
+                Try
+                    ' The field index restarts at 0 for every row, so each sample overwrites the
+                    ' same 46 slots.
+                    MyBox = 0
+                    ' Read out of the text file - start with SampleNum
+                    Input(outTXT, SampNum)
+                    SampleRecs(MyBox).Value = SampNum
+                    ' Read into SampName
+                    Input(outTXT, varsCO2App.SampName)
+                    MyBox = MyBox + 1
+                    SampleRecs(MyBox).Value = varsCO2App.SampName
+                    ' Read into time
+                    Input(outTXT, varsCO2App.SampTime)
+                    MyBox = MyBox + 1
+                    SampleRecs(MyBox).Value = varsCO2App.SampTime
+                    ' Read into sample date
+                    Input(outTXT, varsCO2App.SampDate)
+                    MyBox = MyBox + 1
+                    SampleRecs(MyBox).Value = varsCO2App.SampDate
+                    ' Latitude and longitude are not stored as DBF fields. They only feed the
+                    ' point geometry and the bounding box.
+                    Input(outTXT, varsCO2App.SampLat)
+                    Input(outTXT, varsCO2App.SampLon)
+                    Xmin = fMin(Xmin, SampLon)
+                    Xmax = fMax(Xmax, SampLon)
+                    Ymin = fMin(Ymin, SampLat)
+                    Ymax = fMax(Ymax, SampLat)
+                    ' read in the entire variable list
+                    For counter = 1 To 37
+                        Input(outTXT, varsCO2App.DataC(counter))
+                        MyBox = MyBox + 1
+                        SampleRecs(MyBox).Value = varsCO2App.DataC(counter)
+                    Next counter
+                    ' Now deal with the other files written from the
+                    '   regional parameters and flux calculations
+                    Input(outTXT, varsCO2App.CO2FluxParams.pCO2Air)
+                    MyBox = MyBox + 1
+                    SampleRecs(MyBox).Value = varsCO2App.CO2FluxParams.pCO2Air
+                    Input(outTXT, varsCO2App.CO2FluxParams.Windspeed)
+                    MyBox = MyBox + 1
+                    SampleRecs(MyBox).Value = varsCO2App.CO2FluxParams.Windspeed
+                    Input(outTXT, varsCO2App.CO2FluxParams.CO2FluxInput)
+                    MyBox = MyBox + 1
+                    SampleRecs(MyBox).Value = varsCO2App.CO2FluxParams.CO2FluxInput
+                    Input(outTXT, varsCO2App.CO2FluxParams.CO2FluxOutput)
+                    MyBox = MyBox + 1
+                    SampleRecs(MyBox).Value = varsCO2App.CO2FluxParams.CO2FluxOutput
+                    ' Read in 5 items (the CO2 Constants stuff directly from legacy program file)
+                    For counter = 1 To 5
+                        Input(outTXT, DummyV)
+                    Next
+                    ' Get the comment section, set comment in samplenumstruct.comments
+                    ' to first 10 characters of comment for linkage w/ DBF file
+                    Input(outTXT, varsCO2App.SampComment)
+                    MyBox = MyBox + 1
+                    ' The comment is cut to 10 characters for the DBF field. Shorter comments are
+                    ' kept whole.
+                    SampleRecs(MyBox).Value = Left(varsCO2App.SampComment, 10)
+                    ' Write out the shapefile info...
+                    ' The way the code is written I need to move the lat/lon numbers into the
+                    ' right place in the shapehead arrays so that whoever is reading or looking
+                    ' at these does I need these numbers in a different place in the shphead
+                    ' array.  So bidirectional movement is required.  Makes my head hurt.
+                    Frecno = Frecno + 1
+                    ' NRec is the 1-based record number, because shapefile record numbers start at
+                    ' 1.
+                    NRec = Frecno + 1
+                    WriteShapeRecords(SHP, SHX, DBFNum, NRec, SampHeadRec, SampleRecs, varsCO2App.SampLon, varsCO2App.SampLat)
+                Catch
+                End Try
+            Loop
+            WriteShapeTails("", strOut, SHP, SHX, DBFNum, Frecno + 1, Xmin, Xmax, Ymin, Ymax, CenterX, CenterY, SampHeadRec)
+            ' FileClose with no argument closes every file opened through FileOpen, including the
+            ' shapefile handles.
+            FileClose()
+            MsgBox("Conversion completed...", MsgBoxStyle.OkOnly + MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Shapefile Output")
+        Catch
+            MsgBox(Err.Description, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "WriteShapeFile")
+            FileClose(outTXT)
+            FileClose(SHP)
+            FileClose(SHX)
+            FileClose(DBFNum)
+        End Try
+    End Sub
+#End Region
+
+    Private Sub butSelectParams_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butSelectParams.Click
+        dlgPreferences.Show()
+    End Sub
+
+    Private Sub cmdProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProcess.Click
+        Dim status As Boolean
+
+        ' Tab 0 is single-sample mode. bBatch must be set before ComputeMain runs, and empty paths
+        ' are passed because nothing is read from files.
+        If tabMode.SelectedIndex = 0 Then
+            varsCO2App.bBatch = False
+            GetDateLL()
+            status = ComputeMain("", "")
+            ' The view switches to the results tabs only when the computation reports success.
+            If (status) Then
+                tabMode.SelectedIndex = 0
+                tabIO.SelectedIndex = 1
+                tabResults.SelectedIndex = 0
+            End If
+        Else
+            varsCO2App.bBatch = True
+            ' The batch only runs when both an input name and an output name are set.
+            If Not (txtBFileIn.Text = "") And Not (txtBFileOut.Text = "") Then
+                If Me.CBFormatChecker.Checked Then dlgChecker.Readtest(txtBFileIn.Text, 5)
+                If CorrectFormat Then
+                    dlgChecker.Dispose()
+                    ComputeMain(txtBFileIn.Text, txtBFileOut.Text)
+                Else
+                    dlgChecker.Dispose()
+                End If
+            End If
+        End If
+    End Sub
+
+#Region "imported code"
+    Private Sub chkRecord_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRecord.CheckedChanged
+        Dim strFormat As String
+        If chkRecord.Checked Then
+            FormFileIn = ""
+            Dim openDlg As New SaveFileDialog
+            With openDlg
+                .AddExtension = True
+                .Title = "Output CO2calc File"
+                .DefaultExt = "txt"
+                .OverwritePrompt = True
+                .Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
+                .ShowDialog()
+                txtFileName.Text = .FileName
+                varsCO2App.FormFileIn = .FileName
+            End With
+            ' Recording is switched on only when a file name was chosen. The header row is written
+            ' once, when the file is opened.
+            If varsCO2App.FormFileIn <> "" Then
+                varsCO2App.bRecord = True
+                fnSaveFile = FreeFile()
+                FileOpen(fnSaveFile, varsCO2App.FormFileIn, OpenMode.Output, OpenAccess.Write)
+                ' The column order here is the order mnu4ShapeFile_Click reads back: four
+                ' identifiers, latitude, longitude, 37 values, four flux values, five settings,
+                ' then the comment. Adding or moving a column shifts every field after it in the
+                ' shapefile.
+                strFormat = "SampleID,Name,Time,Date,Latitude (decimal degrees),Longitude (decimal degrees),Salinity (psu),temperature(C),Pressure (dbars),Total P (micromol/kgSW),Total Si (micromol/kgSW),TA (micromol/kgSW),TCO2 (micromol/kgSW),pH(chosed scale),fCO2 (microatm),pCO2 (microatm),HCO3 (micromol/kgSW),CO3 (micromol/kgSW),CO2 (micromol/kgSW),B Alk (micromol/kgSW),OH (micromol/kgSW),P Alk (micromol/kgSW),Si Alk (micromol/kgSW),Revelle ,O Ca,O Ar ,xCO2  (dry at 1 atm) (ppm),t(C) adjusted,P (dbars) adjusted,pH adjusted,fCO2 adjusted (microatm),pCO2 adjusted(microatm),HCO3 adjusted(micromol/kgSW),CO3 adjusted (micromol/kgSW),CO2 adjusted(micromol/kgSW),B Alk adjusted(micromol/kgSW),OH adjusted (micromol/kgSW),P Alk adjusted(micromol/kgSW),Si Alk adjusted (micromol/kgSW),Revelle adjusted,O Ca adjusted,O Ar adjusted,xCO2 out (dry at 1 atm) (ppm),pCO2_air,Windspeed,CO2 Flux,CO2 Flux adjusted,CO2Constants,KHSO4,pH Scale,Air-Sea Flux,Windspeed Units,Comment"
+                PrintLine(fnSaveFile, strFormat)
+            Else
+                varsCO2App.bRecord = False
+            End If
+        Else
+            varsCO2App.bRecord = False
+            ' Closing with no argument also closes any other FileOpen handle that is still open,
+            ' not only fnSaveFile.
+            FileClose()
+            txtFileName.Text = ""
+        End If
+    End Sub
+
+    Private Sub butClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butClear.Click
+        ClearForm()
+    End Sub
+
+#End Region
+
+    ' File->BFileIn subroutine
+    ' this subroutine opens a dialog to let the user select a batch file for processing
+    ' the array BatchFIleIn() in declaration part of module is read by the batch processing
+    ' routine -- its a list of all the files to process
+    Private Sub cmdBFileIn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBFileIn.Click
+        Dim i As Short
+        With CDInOpen
+            .Title = "Input CO2calc File"
+            .Filter = "Text File (*.txt)|*.txt|All Files (*.*)|*.*"
+            .Multiselect = True
+            .ShowDialog()
+            ' A cancelled dialog gives no names, so this becomes an empty array. That is why the
+            ' length is checked below before the first name is shown.
+            ReDim varsCO2App.BatchFileIn(.FileNames.Length - 1)
+            For i = varsCO2App.BatchFileIn.GetLowerBound(0) To varsCO2App.BatchFileIn.GetUpperBound(0)
+                varsCO2App.BatchFileIn(i) = .FileNames(i)
+            Next
+        End With
+        If varsCO2App.BatchFileIn.Length > 0 Then
+            txtBFileIn.Text = varsCO2App.BatchFileIn(0)
+        End If
+    End Sub
+
+    ' File->BFileOut subroutine
+    ' this subroutine opens a dialog to let the user select a name for the output
+    ' file for the batch process.  The name gets dumped into a string at the top
+    ' of the module
+    Private Sub cmdBFileOut_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBFileOut.Click
+        Dim openDlg As New SaveFileDialog
+        With openDlg
+            .AddExtension = True
+            .Title = "Output CO2calc File"
+            .DefaultExt = "txt"
+            .OverwritePrompt = True
+            .Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
+            .ShowDialog()
+            txtBFileOut.Text = .FileName
+            varsCO2App.BatchFileOut = .FileName
+        End With
+        varsCO2App.Pts = 0
+    End Sub
+
+    ' Tools->Constants subroutine
+    ' pops up the main dialog form
+    Private Sub mnu2Constants_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu2Constants.Click
+        dlgPreferences.Show()
+    End Sub
+
+    Private Sub butGetTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butGetTime.Click
+        Dim d As DateTime = Now
+        ' Uses the 24-hour format, for example 14:05:09. The stored time and the shown time come
+        ' from the same instant.
+        SampTime = Format(d, "HH:mm:ss")
+        txtTime.Text = Format(d, "HH:mm:ss")
+    End Sub
+
+    Private Sub mnu5Plots_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu5Plots.Click
+        Dim datasets As New frmPlots()
+        datasets.Show()
+    End Sub
+
+
+    Private Sub txtLatitude_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles txtLatitude.MaskInputRejected
+
+    End Sub
+
+    Private Sub mnu50View_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu50View.Click
+
+    End Sub
+
+    Private Sub mnu2Prep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu2Prep.Click
+
+    End Sub
+
+    Private Sub tmodeBatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmodeBatch.Click
+
+    End Sub
+
+    Private Sub txtDate_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles txtDate.MaskInputRejected
+
+    End Sub
+
+    Private Sub Label73_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label73.Click
+
+    End Sub
+End Class
