@@ -92,7 +92,7 @@ Partial Friend Class CO2calcMain
             varsCO2App.WhichKs = Val(GetSetting("MyApp", "Preferences", "WhichKs", "4"))
             ' The defaults apply only when a value is missing. Val turns saved text that does not
             ' start with a number into 0.
-            varsCO2App.WhoseKSO4 = Val(GetSetting("MyApp", "Preferences", "WhoseKSO4", "1"))
+            varsCO2App.WhoseKSO4 = Val(GetSetting("MyApp", "Preferences", "WhichKSO4", "1"))
             varsCO2App.pHScale = Val(GetSetting("MyApp", "Preferences", "pHScale", "2"))
             ' The stored value name is spelled "WhickB", so renaming it here would stop previously
             ' saved choices from being read and fall back to "1".

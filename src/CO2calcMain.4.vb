@@ -12,20 +12,20 @@ Partial Class CO2calcMain
         Dim MinDeg As Short
         Dim SecDeg As Single
         'Get date and date and time
-        If txtDate.Mask = "##/##/####" Then
-            ' When the date box still holds only its empty "##/##/####" mask, today's date is used
-            ' and shown so the sample always gets a date.
+        If txtDate.MaskedTextProvider.AssignedEditPositionCount = 0 Then
+            ' When nothing was typed into the date box, today's date is used and shown so the
+            ' sample always gets a date; a typed date is kept.
             SampDate = CStr(Format(Now, "Short Date"))
             txtDate.Text = SampDate
         Else
-            SampDate = txtDate.Mask
+            SampDate = txtDate.Text
         End If
-        If txtTime.Mask = "##:##:##" Then
+        If txtTime.MaskedTextProvider.AssignedEditPositionCount = 0 Then
             ' Same rule for time, using a 24-hour clock so that times after noon keep their order.
             SampTime = CStr(Format(Now, "HH:mm:ss"))
             txtTime.Text = SampTime
         Else
-            SampTime = txtTime.Mask
+            SampTime = txtTime.Text
         End If
 
         If bDMS = True Then

@@ -143,7 +143,7 @@ Partial Friend Class CO2calcMain
                     MyBox = MyBox + 1
                     ' The comment is cut to 10 characters for the DBF field. Shorter comments are
                     ' kept whole.
-                    SampleRecs(MyBox).Value = Left(varsCO2App.SampComment, 10)
+                    SampleRecs(MyBox).Value = Microsoft.VisualBasic.Left(varsCO2App.SampComment, 10)
                     ' Write out the shapefile info...
                     ' The way the code is written I need to move the lat/lon numbers into the
                     ' right place in the shapehead arrays so that whoever is reading or looking
@@ -195,7 +195,7 @@ Partial Friend Class CO2calcMain
             varsCO2App.bBatch = True
             ' The batch only runs when both an input name and an output name are set.
             If Not (txtBFileIn.Text = "") And Not (txtBFileOut.Text = "") Then
-                If Me.CBFormatChecker.Checked Then dlgChecker.Readtest(txtBFileIn.Text, 5)
+                If Me.CBFormatChecker.Checked Then dlgChecker.Readtest(txtBFileIn.Text, 5) Else CorrectFormat = True
                 If CorrectFormat Then
                     dlgChecker.Dispose()
                     ComputeMain(txtBFileIn.Text, txtBFileOut.Text)
@@ -232,7 +232,7 @@ Partial Friend Class CO2calcMain
                 ' identifiers, latitude, longitude, 37 values, four flux values, five settings,
                 ' then the comment. Adding or moving a column shifts every field after it in the
                 ' shapefile.
-                strFormat = "SampleID,Name,Time,Date,Latitude (decimal degrees),Longitude (decimal degrees),Salinity (psu),temperature(C),Pressure (dbars),Total P (micromol/kgSW),Total Si (micromol/kgSW),TA (micromol/kgSW),TCO2 (micromol/kgSW),pH(chosed scale),fCO2 (microatm),pCO2 (microatm),HCO3 (micromol/kgSW),CO3 (micromol/kgSW),CO2 (micromol/kgSW),B Alk (micromol/kgSW),OH (micromol/kgSW),P Alk (micromol/kgSW),Si Alk (micromol/kgSW),Revelle ,O Ca,O Ar ,xCO2  (dry at 1 atm) (ppm),t(C) adjusted,P (dbars) adjusted,pH adjusted,fCO2 adjusted (microatm),pCO2 adjusted(microatm),HCO3 adjusted(micromol/kgSW),CO3 adjusted (micromol/kgSW),CO2 adjusted(micromol/kgSW),B Alk adjusted(micromol/kgSW),OH adjusted (micromol/kgSW),P Alk adjusted(micromol/kgSW),Si Alk adjusted (micromol/kgSW),Revelle adjusted,O Ca adjusted,O Ar adjusted,xCO2 out (dry at 1 atm) (ppm),pCO2_air,Windspeed,CO2 Flux,CO2 Flux adjusted,CO2Constants,KHSO4,pH Scale,Air-Sea Flux,Windspeed Units,Comment"
+                strFormat = RecordHeader
                 PrintLine(fnSaveFile, strFormat)
             Else
                 varsCO2App.bRecord = False

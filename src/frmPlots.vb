@@ -211,8 +211,8 @@ Partial Public Class frmPlots
 
 
     Private Sub ScatterGraph1_MouseClick1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScatterGraph1.MouseClick
-        ' A right click opens the scale settings form. A left click does nothing.
-        If e.Button = MouseButtons.Right Then frmPlotScales.Show()
+        ' A right click opens the scale settings form for this window. A left click does nothing.
+        If e.Button = MouseButtons.Right Then frmPlotScales.Show(Me)
     End Sub
 
 
@@ -364,6 +364,16 @@ Partial Public Class frmPlots
 
         ' add the chart to the graphics
         ScatterPlot1.Draw(New ComponentDrawArgs(graphics, graphBounds))
+    End Sub
+
+    ' The page's margin bounds: a y-axis strip on the left, an x-axis strip at the bottom and the
+    ' graph area beside and above them.
+    Private Sub GetElementsBounds(ByVal e As PrintPageEventArgs, ByRef graphBounds As Rectangle, ByRef xAxisBounds As Rectangle, ByRef yAxisBounds As Rectangle)
+        Dim m As Rectangle = e.MarginBounds
+        Dim yAxisWidth As Integer = m.Width \ 8, xAxisHeight As Integer = m.Height \ 12
+        graphBounds = New Rectangle(m.X + yAxisWidth, m.Y, m.Width - yAxisWidth, m.Height - xAxisHeight)
+        xAxisBounds = New Rectangle(graphBounds.X, graphBounds.Bottom, graphBounds.Width, xAxisHeight)
+        yAxisBounds = New Rectangle(m.X, m.Y, yAxisWidth, graphBounds.Height)
     End Sub
 
     ' return the print page event handler to respond to the printing events.

@@ -494,8 +494,8 @@ Module modShapeWrite
             FilePut(lunDBF, CByte(Month(Today())), -1)
             bChar = CByte(Month(Today()))
 
-            FilePut(lunDBF, CByte(Day(Today())), -1)
-            bChar = CByte(Day(Today()))
+            FilePut(lunDBF, CByte(DateAndTime.Day(Today())), -1)
+            bChar = CByte(DateAndTime.Day(Today()))
             ' An Integer 0 fills the 4-byte record count for now. WriteDBFClose writes the real
             ' count once it is known.
             FilePut(lunDBF, 0, -1)

@@ -16,9 +16,9 @@ Dim zFile As ZipForge
             .AddFiles(Folder + "\doc.kml")
             If Not System.IO.Directory.Exists((Folder & "\files")) Then MkDir(Folder & "\files")
             My.Computer.Clipboard.SetImage(frmAbout.Picture1.Image)
-            frmAbout.Picture1.Image.Save(Folder & "\files\CO2Calc.png")
+            frmAbout.Picture1.Image.Save(Path.Combine(Folder, "files", "CO2Calc.png"))
             My.Computer.Clipboard.SetImage(frmAbout.PictureBox1.Image)
-            frmAbout.PictureBox1.Image.Save(Folder & "\files\CO2Calc48x48.ico")
+            frmAbout.PictureBox1.Image.Save(Path.Combine(Folder, "files", "CO2Calc48x48.ico"))
             ' Both images must be saved before this line; the co2*.* mask picks up both of them.
             .AddFiles(Folder + "\files\co2*.*")
             .CloseArchive()
