@@ -46,4 +46,17 @@ Public Class CalculationTests
         check("K0_in", modCO2sys.K0In) : check("K0_out", modCO2sys.K0Out)
         Assert.True(bad.Count = 0, label & ": " & String.Join("; ", bad))
     End Sub
+
+    ' The flux of case a-K1K2-4 at adjusted conditions (10 °C, K0 and pCO2 of the reference) against
+    ' 400 µatm in the air, by each choice, and in knots
+    <Theory>
+    <InlineData(1, 1, -47.354793758676514)>
+    <InlineData(2, 1, -43.230343979695014)>
+    <InlineData(3, 1, -37.18405321360476)>
+    <InlineData(2, 2, -5.885766249779036)>
+    Public Sub FluxFollowsTheChosenParameterisationAndUnit(whoseFlux As Short, units As Short, expected As Double)
+        varsCO2App.WhoseFlux = whoseFlux
+        varsCO2App.WhichWSUnits = units
+        Assert.Equal(expected, modCO2sys.CO2Flux(10, 0.04387929398, 209.6587742, 400, 10), 9)
+    End Sub
 End Class

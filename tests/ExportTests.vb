@@ -1,0 +1,153 @@
+Imports System.Drawing
+Imports System.IO
+Imports System.IO.Compression
+Imports System.Reflection
+Imports CO2calc
+Imports NationalInstruments.UI
+
+Public Class ExportTests
+    Implements IDisposable
+
+    Private ReadOnly Main As CO2calcMain
+    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "co2calc-export-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly Processed As String = Path.Combine(Dir, "cruise.txt")
+    Private ReadOnly Lons As Double() = {-83.2, -83.1, -82.9}
+    Private ReadOnly Lats As Double() = {27.5, 27.6, 27.8}
+
+    ' A processed file of three rows, made by the program's batch
+    Public Sub New()
+        Directory.CreateDirectory(Dir)
+        Main = New CO2calcMain()
+        Main.Show()
+        varsCO2App.WhichKs = 4 : varsCO2App.WhoseKSO4 = 1 : varsCO2App.whichB = 1 : varsCO2App.pHScale = 1
+        varsCO2App.BatchFileIn = Nothing
+        Dim input = Path.Combine(Dir, "in.txt")
+        File.WriteAllLines(input, {"header", _
+            "1,A,10:00:00,06/01/2024,27.5,-83.2,35,25,0,1,10,10,1000,2300,2000,,,,400,10,a", _
+            "2,B,11:00:00,06/01/2024,27.6,-83.1,35,20,0,1,10,10,1000,2300,2000,,,,400,10,b", _
+            "3,C,12:00:00,06/01/2024,27.8,-82.9,35,15,0,1,10,10,1000,2300,2000,,,,400,10,c"})
+        varsCO2App.bBatch = True
+        Call New Modal().Run(Sub() Main.ComputeMain(input, Processed))
+        varsCO2App.bBatch = False
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Main.Close()
+        Main.Dispose()
+        Directory.Delete(Dir, True)
+    End Sub
+
+    <Fact>
+    Public Sub GoogleEarthPacksAPlacemarkPerRowWithThePictures()
+        Dim cancelled = New Modal({Nothing}).Run(Sub() Main.mnu4KML.PerformClick())
+        Assert.Empty(cancelled.Messages)
+
+        Dim shown = New Modal({Processed, Path.Combine(Dir, "chosen.kmz")}).Run(Sub() Main.mnu4KML.PerformClick())
+
+        Assert.Equal({"KML Output Completed OK", "Conversion completed..."}, shown.Messages)
+        Using kmz = ZipFile.OpenRead(Path.Combine(Dir, "cruise.kmz"))
+            Assert.Equal({"doc.kml", "files/CO2Calc.png", "files/CO2Calc48x48.ico"}, kmz.Entries.Select(Function(e) e.FullName).OrderBy(Function(n) n))
+            Dim kml = New StreamReader(kmz.GetEntry("doc.kml").Open()).ReadToEnd()
+            For i = 0 To 2
+                Assert.Contains(String.Format(Globalization.CultureInfo.InvariantCulture, "<coordinates>{0},{1},0</coordinates>", Lons(i), Lats(i)), kml)
+            Next
+            Assert.Equal(3, kml.Split({"<Placemark>"}, StringSplitOptions.None).Length - 1)
+        End Using
+        Assert.False(File.Exists(Path.Combine(Dir, "doc.kml")))
+        Assert.False(Directory.Exists(Path.Combine(Dir, "files")))
+    End Sub
+
+    <Fact>
+    Public Sub ShapefileWritesThreePointsTheirBoundsAndRecords()
+        Dim shp = Path.Combine(Dir, "cruise.shp")
+        Dim shown = New Modal({Processed, shp}).Run(Sub() Main.mnu4ShapeFile.PerformClick())
+
+        Assert.Equal({"Shapefile Output Completed OK", "Conversion completed..."}, shown.Messages)
+        Dim b = File.ReadAllBytes(shp)
+        Assert.Equal(100 + 3 * 28, b.Length)
+        Assert.Equal({0, 0, 39, 10}, b.Take(4).Select(Function(x) CInt(x)))
+        Assert.Equal(b.Length \ 2, b(27) + 256 * b(26))
+        Assert.Equal(1, BitConverter.ToInt32(b, 32))
+        Assert.Equal({-83.2, 27.5, -82.9, 27.8}, {36, 44, 52, 60}.Select(Function(o) BitConverter.ToDouble(b, o)))
+        For i = 0 To 2
+            Assert.Equal(i + 1, b(100 + 28 * i + 3))
+            Assert.Equal(Lons(i), BitConverter.ToDouble(b, 100 + 28 * i + 12))
+            Assert.Equal(Lats(i), BitConverter.ToDouble(b, 100 + 28 * i + 20))
+        Next
+        Assert.Equal(100 + 3 * 8, New FileInfo(Path.ChangeExtension(shp, ".shx")).Length)
+        Dim dbf = File.ReadAllBytes(Path.ChangeExtension(shp, ".dbf"))
+        Assert.Equal(3, BitConverter.ToInt32(dbf, 4))
+        Assert.Equal(33 + 46 * 32, BitConverter.ToInt16(dbf, 8))
+        Assert.Equal(584, BitConverter.ToInt16(dbf, 10))
+        Assert.Equal(1505 + 3 * 584 + 1, dbf.Length)
+        Assert.Equal("         3", System.Text.Encoding.ASCII.GetString(dbf, 1505 + 2 * 584 + 1, 10))
+        Assert.True(File.Exists(Path.ChangeExtension(shp, ".prj")))
+    End Sub
+
+    ' Where ScatterPlot1 puts each (x, y) on a 200 x 100 page: True where the top of its diamond is.
+    Private Shared Function PointsDrawn(plots As frmPlots, xs As Double(), ys As Double()) As Boolean()
+        Using page As New Bitmap(220, 120), g = Graphics.FromImage(page)
+            plots.ScatterPlot1.Draw(New ComponentDrawArgs(g, New Rectangle(10, 10, 200, 100)))
+            Dim x = plots.XAxis1.Range, y = plots.YAxis1.Range
+            Return xs.Select(Function(xv, i)
+                                 Dim px = CInt(10 + (xv - x.Minimum) / (x.Maximum - x.Minimum) * 200)
+                                 Dim py = CInt(110 - (ys(i) - y.Minimum) / (y.Maximum - y.Minimum) * 100) - 4
+                                 Return px >= 0 AndAlso px < page.Width AndAlso py >= 0 AndAlso py < page.Height AndAlso page.GetPixel(px, py).ToArgb() = Color.Red.ToArgb()
+                             End Function).ToArray()
+        End Using
+    End Function
+
+    Private Function OpenAndPlotpH() As frmPlots
+        Dim plots As New frmPlots()
+        plots.Show()
+        Call New Modal({Processed}).Run(Sub() plots.OpenToolStripMenuItem.PerformClick())
+        plots.ListBox1.SelectedIndex = 0
+        plots.ListBox2.SelectedIndex = 10
+        plots.plotDataButton.PerformClick()
+        Return plots
+    End Function
+
+    <Fact>
+    Public Sub PlotDataDrawsEachRowInThePHRange()
+        Dim pH = File.ReadAllLines(Processed).Skip(1).Select(Function(l) Val(l.Split(","c)(13))).ToArray()
+        Using plots = OpenAndPlotpH()
+            Assert.Equal("File: " & Processed, plots.TSSFileName.Text)
+            Assert.Equal(pH.Min(), plots.YAxis1.Range.Minimum)
+            Assert.Equal(pH.Max(), plots.YAxis1.Range.Maximum)
+            Assert.Equal({True, True, True}, PointsDrawn(plots, {0, 1, 2}, pH))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlotScalesSetTheRangesThatFilePlotKeeps()
+        Dim pH = File.ReadAllLines(Processed).Skip(1).Select(Function(l) Val(l.Split(","c)(13))).ToArray()
+        Using plots = OpenAndPlotpH()
+            plots.GetType().GetMethod("ScatterGraph1_MouseClick1", BindingFlags.NonPublic Or BindingFlags.Instance) _
+                .Invoke(plots, {plots.ScatterGraph1, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+            Dim scales = Application.OpenForms.OfType(Of frmPlotScales)().Single()
+            Assert.Equal(pH.Max(), Val(scales.txtYMax.Text), 9)
+            scales.txtXMin.Text = "0.5" : scales.txtXMax.Text = "4"
+            scales.txtYMin.Text = "7" : scales.txtYMax.Text = "9"
+            scales.butOK.PerformClick()
+            plots.PlotToolStripMenuItem.PerformClick()
+
+            Assert.Equal(New Double() {0.5, 4, 7, 9}, {plots.XAxis1.Range.Minimum, plots.XAxis1.Range.Maximum, plots.YAxis1.Range.Minimum, plots.YAxis1.Range.Maximum})
+            Assert.Equal({False, True, True}, PointsDrawn(plots, {0, 1, 2}, pH))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlotFileThatCannotBeReadIsReported()
+        Dim bad = Path.Combine(Dir, "bad.txt")
+        File.WriteAllLines(bad, {"header", "1,2,3"})
+        Using plots As New frmPlots()
+            For Each c In {({Path.Combine(Dir, "missing.txt"), "File not found"}), ({bad, "Error reading data"})}
+                plots.GetType().GetField("PlotFileName", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(plots, c(0))
+                Dim read As Boolean = True
+                Dim shown = New Modal().Run(Sub() read = plots.ReadPlotData())
+                Assert.False(read)
+                Assert.Equal(c(1), Assert.Single(shown.Messages))
+            Next
+        End Using
+    End Sub
+End Class
