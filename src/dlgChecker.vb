@@ -93,11 +93,13 @@ Friend Class dlgChecker
     Private Sub butCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCancel.Click
         ' Cancel records False whatever radio button is selected.
         varsCO2App.CorrectFormat = False
-        Dispose()
+        Close()
     End Sub
 
     Private Sub butOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOK.Click
-        Dispose()
+        ' Close ends ShowDialog and enables the main window again (Dispose left it disabled under
+        ' Mono); cmdProcess_Click disposes the dialog.
+        Close()
     End Sub
 
     Private Sub dlgChecker_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

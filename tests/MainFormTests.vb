@@ -104,6 +104,7 @@ Public Class MainFormTests
         Main.tabMode.SelectedIndex = 1
         Dim shown = New Modal(onDialog:=Sub(f) CType(f, dlgChecker).butOK.PerformClick()).Run(Sub() Main.cmdProcess.PerformClick())
 
+        Assert.True(Main.Enabled)
         Dim message = Assert.Single(shown.Messages)
         Assert.StartsWith("2 rows written", message)
         Assert.EndsWith("batch-in.txt line 3", message)
