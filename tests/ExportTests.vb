@@ -6,21 +6,14 @@ Imports CO2calc
 Imports NationalInstruments.UI
 
 Public Class ExportTests
-    Implements IDisposable
+    Inherits WithMainForm
 
-    Private ReadOnly Main As CO2calcMain
-    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "co2calc-export-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Processed As String = Path.Combine(Dir, "cruise.txt")
     Private ReadOnly Lons As Double() = {-83.2, -83.1, -82.9}
     Private ReadOnly Lats As Double() = {27.5, 27.6, 27.8}
 
     ' A processed file of three rows, made by the program's batch
     Public Sub New()
-        Directory.CreateDirectory(Dir)
-        Main = New CO2calcMain()
-        Main.Show()
-        varsCO2App.WhichKs = 4 : varsCO2App.WhoseKSO4 = 1 : varsCO2App.whichB = 1 : varsCO2App.pHScale = 1
-        varsCO2App.BatchFileIn = Nothing
         Dim input = Path.Combine(Dir, "in.txt")
         File.WriteAllLines(input, {"header", _
             "1,A,10:00:00,06/01/2024,27.5,-83.2,35,25,0,1,10,10,1000,2300,2000,,,,400,10,a", _
@@ -29,12 +22,6 @@ Public Class ExportTests
         varsCO2App.bBatch = True
         Call New Modal().Run(Sub() Main.ComputeMain(input, Processed))
         varsCO2App.bBatch = False
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Main.Close()
-        Main.Dispose()
-        Directory.Delete(Dir, True)
     End Sub
 
     <Fact>
@@ -97,6 +84,10 @@ Public Class ExportTests
         End Using
     End Function
 
+    Private Function ProcessedpH() As Double()
+        Return File.ReadAllLines(Processed).Skip(1).Select(Function(l) Val(l.Split(","c)(13))).ToArray()
+    End Function
+
     Private Function OpenAndPlotpH() As frmPlots
         Dim plots As New frmPlots()
         plots.Show()
@@ -109,7 +100,7 @@ Public Class ExportTests
 
     <Fact>
     Public Sub PlotDataDrawsEachRowInThePHRange()
-        Dim pH = File.ReadAllLines(Processed).Skip(1).Select(Function(l) Val(l.Split(","c)(13))).ToArray()
+        Dim pH = ProcessedpH()
         Using plots = OpenAndPlotpH()
             Assert.Equal("File: " & Processed, plots.TSSFileName.Text)
             Assert.Equal(pH.Min(), plots.YAxis1.Range.Minimum)
@@ -120,7 +111,7 @@ Public Class ExportTests
 
     <Fact>
     Public Sub PlotScalesSetTheRangesThatFilePlotKeeps()
-        Dim pH = File.ReadAllLines(Processed).Skip(1).Select(Function(l) Val(l.Split(","c)(13))).ToArray()
+        Dim pH = ProcessedpH()
         Using plots = OpenAndPlotpH()
             plots.GetType().GetMethod("ScatterGraph1_MouseClick1", BindingFlags.NonPublic Or BindingFlags.Instance) _
                 .Invoke(plots, {plots.ScatterGraph1, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})

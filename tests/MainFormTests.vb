@@ -2,25 +2,7 @@ Imports System.IO
 Imports CO2calc
 
 Public Class MainFormTests
-    Implements IDisposable
-
-    Private ReadOnly Main As CO2calcMain
-    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "co2calc-tests-" & Guid.NewGuid().ToString("N"))
-
-    Public Sub New()
-        Directory.CreateDirectory(Dir)
-        Main = New CO2calcMain()
-        Main.Show()
-        varsCO2App.WhichKs = 4 : varsCO2App.WhoseKSO4 = 1 : varsCO2App.whichB = 1 : varsCO2App.pHScale = 1
-        varsCO2App.WhoseFlux = 1 : varsCO2App.WhichWSUnits = 1
-        varsCO2App.BatchFileIn = Nothing
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Main.Close()
-        Main.Dispose()
-        Directory.Delete(Dir, True)
-    End Sub
+    Inherits WithMainForm
 
     ' Case a-K1K2-4 of the reference figures, with pCO2 air 400 µatm and wind 10 m/s
     Private Sub TypeSample(TA As String, TCO2 As String, Optional pH As String = "", Optional fCO2 As String = "", Optional pCO2 As String = "")
