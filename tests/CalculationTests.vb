@@ -6,9 +6,10 @@ Imports CO2calc
 Public Class CalculationTests
     Private Shared ReadOnly Names As String() = {"pH", "fCO2", "pCO2", "HCO3", "CO3", "CO2", "BAlk", "OH", "PAlk", "SiAlk", "Revelle", "OmegaCa", "OmegaAr", "xCO2"}
 
+    Private Shared ReadOnly Lines As String() = File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "carbonate-cases.csv"))
+
     Public Shared Iterator Function Cases() As IEnumerable(Of Object())
-        Dim lines = File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "carbonate-cases.csv"))
-        For Each line In lines.Skip(1)
+        For Each line In Lines.Skip(1)
             Yield New Object() {line.Split(","c)(0)}
         Next
     End Function
@@ -16,9 +17,8 @@ Public Class CalculationTests
     ' Each reference case: every result at input and adjusted conditions, and K0 for the flux.
     <Theory, MemberData(NameOf(Cases))>
     Public Sub MatchesReferenceCase(label As String)
-        Dim lines = File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "carbonate-cases.csv"))
-        Dim head = lines(0).Split(","c).ToList()
-        Dim row = lines.First(Function(l) l.StartsWith(label & ",")).Split(","c)
+        Dim head = Lines(0).Split(","c).ToList()
+        Dim row = Lines.First(Function(l) l.StartsWith(label & ",")).Split(","c)
         Dim v = Function(name As String) As Double
                     Dim s = row(head.IndexOf(name))
                     Return If(s = "", Double.NaN, Double.Parse(s, Globalization.CultureInfo.InvariantCulture))
