@@ -72,6 +72,13 @@ Partial Friend Class CO2calcMain
             txtLongitude.Mask = "###" & Chr(176) & "##'##.####" & Chr(34)
             txtDate.Mask = "##/##/####"
             txtTime.Mask = "##:##:##"
+            ' Under Mono, setting Mask makes a new mask provider without the designer's ResetOnPrompt,
+            ' so it is set again after each mask (here and in mnu2DD_Click and mnu2DMS_Click): a 0,
+            ' the prompt character, then stays a 0.
+            txtLatitude.ResetOnPrompt = False
+            txtLongitude.ResetOnPrompt = False
+            txtDate.ResetOnPrompt = False
+            txtTime.ResetOnPrompt = False
 
             cboEastWest.Items.Add("W")
             cboEastWest.Items.Add("E")

@@ -90,6 +90,8 @@ GetDateLLErr:
         bDMS = False
         Me.txtLatitude.Mask = "##.########"
         Me.txtLongitude.Mask = "###.########"
+        Me.txtLatitude.ResetOnPrompt = False
+        Me.txtLongitude.ResetOnPrompt = False
         Me.mnu2DD.Checked = True
         Me.mnu2DMS.Checked = False
         ' DoEvents repaints the menu checks and the new masks straight away.
@@ -99,6 +101,8 @@ GetDateLLErr:
         bDMS = True
         Me.txtLatitude.Mask = "##" + CStr(Chr(176)) + "##'##.####" & ControlChars.Quote
         Me.txtLongitude.Mask = "###" + CStr(Chr(176)) + "##'##.####" & ControlChars.Quote
+        Me.txtLatitude.ResetOnPrompt = False
+        Me.txtLongitude.ResetOnPrompt = False
         Me.mnu2DMS.Checked = True
         Me.mnu2DD.Checked = False
         Application.DoEvents()

@@ -1003,7 +1003,7 @@ Partial Class CO2calcMain
         '
         'txtTime
         '
-        Me.txtTime.AllowPromptAsInput = False
+        Me.txtTime.ResetOnPrompt = False
         Me.txtTime.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtTime.Location = New System.Drawing.Point(133, 73)
         Me.txtTime.Name = "txtTime"
@@ -1013,7 +1013,7 @@ Partial Class CO2calcMain
         '
         'txtDate
         '
-        Me.txtDate.AllowPromptAsInput = False
+        Me.txtDate.ResetOnPrompt = False
         Me.txtDate.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtDate.Location = New System.Drawing.Point(131, 33)
         Me.txtDate.Name = "txtDate"
@@ -1023,7 +1023,7 @@ Partial Class CO2calcMain
         '
         'txtLongitude
         '
-        Me.txtLongitude.AllowPromptAsInput = False
+        Me.txtLongitude.ResetOnPrompt = False
         Me.txtLongitude.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtLongitude.Location = New System.Drawing.Point(240, 73)
         Me.txtLongitude.Name = "txtLongitude"
@@ -1033,7 +1033,7 @@ Partial Class CO2calcMain
         '
         'txtLatitude
         '
-        Me.txtLatitude.AllowPromptAsInput = False
+        Me.txtLatitude.ResetOnPrompt = False
         Me.txtLatitude.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtLatitude.Location = New System.Drawing.Point(240, 33)
         Me.txtLatitude.Name = "txtLatitude"
@@ -3128,6 +3128,7 @@ Partial Class CO2calcMain
         Me.lblFlux.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.lblFlux.Size = New System.Drawing.Size(110, 15)
         Me.lblFlux.TabIndex = 152
+        Me.lblFlux.UseMnemonic = False
         '
         'lblpHScale
         '
@@ -3164,6 +3165,7 @@ Partial Class CO2calcMain
         Me.lblConstants.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.lblConstants.Size = New System.Drawing.Size(187, 35)
         Me.lblConstants.TabIndex = 149
+        Me.lblConstants.UseMnemonic = False
         '
         'butSelectParams
         '

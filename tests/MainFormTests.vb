@@ -122,12 +122,19 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub SampleKeepsTypedDateAndTimeAndTakesNowForEmptyBoxes()
-        Main.txtDate.Text = "11/12/1999"
-        Main.txtTime.Text = "11:12:13"
-        Main.GetDateLL()
-        Assert.Equal("11/12/1999", varsCO2App.SampDate)
-        Assert.Equal("11:12:13", varsCO2App.SampTime)
+    Public Sub SampleKeepsTypedDateTimeAndPositionWithZerosAndTakesNowForEmptyBoxes()
+        Main.txtDate.Text = "10/05/2020"
+        Main.txtTime.Text = "10:05:00"
+        For Each position In {(Main.mnu2DD, "27.50139", "083.08333"), (Main.mnu2DMS, "27°30'05""", "083°05'00""")}
+            position.Item1.PerformClick()
+            Main.txtLatitude.Text = position.Item2
+            Main.txtLongitude.Text = position.Item3
+            Main.GetDateLL()
+            Assert.Equal("10/05/2020", varsCO2App.SampDate)
+            Assert.Equal("10:05:00", varsCO2App.SampTime)
+            Assert.Equal(27.50139, Val(varsCO2App.SampLat), 5)
+            Assert.Equal(83.08333, Val(varsCO2App.SampLon), 5)
+        Next
 
         Main.txtDate.Text = ""
         Main.txtTime.Text = ""
