@@ -335,7 +335,7 @@ Partial Public Class frmPlots
 
     End Sub
 
-    Private Sub OnPrintClick(ByVal sender As Object, ByVal e As EventArgs) Handles printButton.Click
+    Private Sub OnPrintClick(ByVal sender As Object, ByVal e As EventArgs) Handles printButton.Click, PrintStripMenuItem1.Click
 
         Dim ppBoxPrintDocument As PrintDocument = Nothing
 
@@ -384,6 +384,23 @@ Partial Public Class frmPlots
         handler = AddressOf PrintPageOnlySineWave
         Return handler
     End Function
+
+    ' The Help menu does what the main window's Help menu does.
+    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
+        Help.ShowHelp(Me, "co2calchelp.chm", HelpNavigator.TableOfContents)
+    End Sub
+
+    Private Sub IndexToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndexToolStripMenuItem.Click
+        Help.ShowHelp(Me, "co2calchelp.chm", HelpNavigator.Index)
+    End Sub
+
+    Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem.Click
+        Help.ShowHelp(Me, "co2calchelp.chm", HelpNavigator.Find, "")
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        frmAbout.Show()
+    End Sub
 
     Private Sub plotDataButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plotDataButton.Click
 

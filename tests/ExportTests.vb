@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.Drawing
 Imports System.IO
 Imports System.IO.Compression
@@ -110,7 +111,7 @@ Public Class ExportTests
     End Sub
 
     <Fact>
-    Public Sub PlotScalesSetTheRangesThatFilePlotKeeps()
+    Public Sub PlotScalesRedrawTheGraphAtTheNewRanges()
         Dim pH = ProcessedpH()
         Using plots = OpenAndPlotpH()
             plots.GetType().GetMethod("ScatterGraph1_MouseClick1", BindingFlags.NonPublic Or BindingFlags.Instance) _
@@ -119,11 +120,46 @@ Public Class ExportTests
             Assert.Equal(pH.Max(), Val(scales.txtYMax.Text), 9)
             scales.txtXMin.Text = "0.5" : scales.txtXMax.Text = "4"
             scales.txtYMin.Text = "7" : scales.txtYMax.Text = "9"
+            Application.DoEvents()
+            Dim painted As New List(Of Double())
+            AddHandler plots.ScatterGraph1.Paint, Sub() painted.Add({plots.XAxis1.Range.Minimum, plots.XAxis1.Range.Maximum, plots.YAxis1.Range.Minimum, plots.YAxis1.Range.Maximum})
             scales.butOK.PerformClick()
-            plots.PlotToolStripMenuItem.PerformClick()
+            Application.DoEvents()
 
-            Assert.Equal(New Double() {0.5, 4, 7, 9}, {plots.XAxis1.Range.Minimum, plots.XAxis1.Range.Maximum, plots.YAxis1.Range.Minimum, plots.YAxis1.Range.Maximum})
+            Assert.Equal(New Double() {0.5, 4, 7, 9}, painted.Last())
             Assert.Equal({False, True, True}, PointsDrawn(plots, {0, 1, 2}, pH))
+        End Using
+    End Sub
+
+    ' File > Print sends the page to the default printer: the cups-pdf printer that .ci/run sets up
+    ' writes it into ~/PDF.
+    <Fact>
+    Public Sub PlotWindowMenusPrintTheAxesAndOpenAbout()
+        Dim pH = ProcessedpH()
+        Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), {})
+        Using plots = OpenAndPlotpH()
+            Assert.Empty(New Modal().Run(Sub() plots.PrintStripMenuItem1.PerformClick()).Messages)
+            Dim printed As FileInfo = Nothing, length As Long = -1
+            Dim waited = Stopwatch.StartNew()
+            Do Until (printed IsNot Nothing AndAlso printed.Length = length AndAlso length > 0) OrElse waited.Elapsed.TotalSeconds > 60
+                If printed IsNot Nothing Then length = printed.Length
+                Threading.Thread.Sleep(1000)
+                Dim found = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault(), Nothing)
+                If found IsNot Nothing Then printed = New FileInfo(found)
+            Loop
+            Assert.NotNull(printed)
+            Using pdftotext = Process.Start(New ProcessStartInfo("pdftotext", """" & printed.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim text = pdftotext.StandardOutput.ReadToEnd()
+                For Each shown In {"Sample", "pH", "0", "2", pH.Min().ToString("G6"), pH.Max().ToString("G6")}
+                    Assert.Contains(shown, text.Split({" "c, vbLf(0)}, StringSplitOptions.RemoveEmptyEntries))
+                Next
+            End Using
+
+            plots.AboutToolStripMenuItem.PerformClick()
+            Dim about = Application.OpenForms.OfType(Of frmAbout)().Single()
+            Assert.True(about.Visible)
+            about.Close()
         End Using
     End Sub
 

@@ -44,10 +44,43 @@ Namespace NationalInstruments.UI
         End Sub
     End Class
 
+    ' A plot or an axis: the graph that holds it, which it repaints when it changes.
+    Public MustInherit Class GraphPart
+        Friend Graph As Control
+    End Class
+
     Public MustInherit Class Axis
+        Inherits GraphPart
         Public Property Mode As AxisMode
-        Public Property Range As New Range(0, 10)
         Public Property Caption As String = ""
+        Private _range As New Range(0, 10)
+
+        ' A new range repaints the graph that holds the axis.
+        Public Property Range As Range
+            Get
+                Return _range
+            End Get
+            Set(value As Range)
+                _range = value
+                If Graph IsNot Nothing Then Graph.Invalidate()
+            End Set
+        End Property
+
+        ' Writes text into a layout rectangle of the page. Where a page unit is not a pixel of the
+        ' device (a printed page, in 1/100 inch), the text is written in points: Mono's printing
+        ' places text as though its page unit were a point, so that most of it fell off the page.
+        Protected Shared Sub DrawText(g As Graphics, text As String, layout As RectangleF, format As StringFormat)
+            Dim font = SystemFonts.DefaultFont
+            Dim pointsPerUnit = font.GetHeight(72) / font.GetHeight(g)
+            If Math.Round(72 / pointsPerUnit) = Math.Round(g.DpiY) Then
+                g.DrawString(text, font, Brushes.Black, layout, format)
+                Return
+            End If
+            Dim unit = g.PageUnit
+            g.PageUnit = GraphicsUnit.Point
+            g.DrawString(text, font, Brushes.Black, New RectangleF(layout.X * pointsPerUnit, layout.Y * pointsPerUnit, layout.Width * pointsPerUnit, layout.Height * pointsPerUnit), format)
+            g.PageUnit = unit
+        End Sub
     End Class
 
     Public Class XAxis
@@ -55,11 +88,11 @@ Namespace NationalInstruments.UI
         Public Sub Draw(args As ComponentDrawArgs, position As XAxisPosition)
             Dim b = args.Bounds
             Using f As New StringFormat With {.Alignment = StringAlignment.Center}
-                args.Graphics.DrawString(Caption, SystemFonts.DefaultFont, Brushes.Black, New RectangleF(b.X, b.Bottom - 16, b.Width, 16), f)
+                DrawText(args.Graphics, Caption, New RectangleF(b.X, b.Bottom - 16, b.Width, 16), f)
             End Using
-            args.Graphics.DrawString(Range.Minimum.ToString("G6"), SystemFonts.DefaultFont, Brushes.Black, b.X, b.Y)
+            DrawText(args.Graphics, Range.Minimum.ToString("G6"), New RectangleF(b.X, b.Y, b.Width, 16), StringFormat.GenericDefault)
             Using f As New StringFormat With {.Alignment = StringAlignment.Far}
-                args.Graphics.DrawString(Range.Maximum.ToString("G6"), SystemFonts.DefaultFont, Brushes.Black, New RectangleF(b.X, b.Y, b.Width, 16), f)
+                DrawText(args.Graphics, Range.Maximum.ToString("G6"), New RectangleF(b.X, b.Y, b.Width, 16), f)
             End Using
         End Sub
     End Class
@@ -69,20 +102,20 @@ Namespace NationalInstruments.UI
         Public Sub Draw(args As ComponentDrawArgs, position As YAxisPosition)
             Dim b = args.Bounds
             Using f As New StringFormat With {.Alignment = StringAlignment.Far}
-                args.Graphics.DrawString(Range.Maximum.ToString("G6"), SystemFonts.DefaultFont, Brushes.Black, New RectangleF(b.X, b.Y, b.Width - 2, 16), f)
-                args.Graphics.DrawString(Caption, SystemFonts.DefaultFont, Brushes.Black, New RectangleF(b.X, b.Y + b.Height \ 2 - 8, b.Width - 2, 32), f)
-                args.Graphics.DrawString(Range.Minimum.ToString("G6"), SystemFonts.DefaultFont, Brushes.Black, New RectangleF(b.X, b.Bottom - 16, b.Width - 2, 16), f)
+                DrawText(args.Graphics, Range.Maximum.ToString("G6"), New RectangleF(b.X, b.Y, b.Width - 2, 16), f)
+                DrawText(args.Graphics, Caption, New RectangleF(b.X, b.Y + b.Height \ 2 - 8, b.Width - 2, 32), f)
+                DrawText(args.Graphics, Range.Minimum.ToString("G6"), New RectangleF(b.X, b.Bottom - 16, b.Width - 2, 16), f)
             End Using
         End Sub
     End Class
 
     Public Class ScatterPlot
+        Inherits GraphPart
         Public Property PointColor As Color = Color.Red
         Public Property PointStyle As PointStyle
         Public Property ToolTipsEnabled As Boolean
         Public Property XAxis As XAxis
         Public Property YAxis As YAxis
-        Friend Graph As Control
         Friend XData As Double() = {}
         Friend YData As Double() = {}
 
@@ -121,9 +154,9 @@ Namespace NationalInstruments.UI.WindowsForms
         Inherits Control
         Implements ISupportInitialize
 
-        Public ReadOnly Property Plots As New PlotCollection(Me)
-        Public ReadOnly Property XAxes As New ItemCollection(Of XAxis)
-        Public ReadOnly Property YAxes As New ItemCollection(Of YAxis)
+        Public ReadOnly Property Plots As New PartCollection(Of ScatterPlot)(Me)
+        Public ReadOnly Property XAxes As New PartCollection(Of XAxis)(Me)
+        Public ReadOnly Property YAxes As New PartCollection(Of YAxis)(Me)
         Public Property UseColorGenerator As Boolean
         Public Property Caption As String = ""
 
@@ -161,15 +194,15 @@ Namespace NationalInstruments.UI.WindowsForms
             ResumeLayout()
         End Sub
 
-        Public Class PlotCollection
-            Inherits ItemCollection(Of ScatterPlot)
+        Public Class PartCollection(Of T As GraphPart)
+            Inherits ItemCollection(Of T)
             Private ReadOnly owner As ScatterGraph
             Friend Sub New(owner As ScatterGraph)
                 Me.owner = owner
             End Sub
-            Protected Overrides Sub InsertItem(index As Integer, plot As ScatterPlot)
-                plot.Graph = owner
-                MyBase.InsertItem(index, plot)
+            Protected Overrides Sub InsertItem(index As Integer, part As T)
+                part.Graph = owner
+                MyBase.InsertItem(index, part)
             End Sub
         End Class
     End Class
