@@ -57,6 +57,13 @@ Partial Friend Class CO2calcMain
         tabResults.TabPages.Item(1).Enabled = True
 
         If varsCO2App.bRecord Then
+            ' The plot window's File > Open and the ARC/Map export close every FileOpen file, the
+            ' record file too: it is then opened again to add this row.
+            Try
+                FileAttr(fnSaveFile)
+            Catch ex As IO.IOException
+                FileOpen(fnSaveFile, varsCO2App.FormFileIn, OpenMode.Append, OpenAccess.Write)
+            End Try
             Pts = Pts + 1
             WriteRecord(fnSaveFile, Pts, Val(SampLat) * If(SampLatDir = "S", -1, 1), Val(SampLon) * If(SampLonDir = "W", -1, 1))
         End If

@@ -76,6 +76,26 @@ Public Class MainFormTests
         Assert.Equal(8.04285, Val(rows(0)(13)), 5)
     End Sub
 
+    ' The plot window's File > Open closes every FileOpen file, the record file too.
+    <Fact>
+    Public Sub RecordGoesOnAfterThePlotWindowOpensTheRecordFile()
+        Dim record = Path.Combine(Dir, "record.txt")
+        varsCO2App.Pts = 0
+        Call New Modal({record}).Run(Sub() Main.chkRecord.Checked = True)
+        TypeSample("2300", "2000")
+        Main.cmdProcess.PerformClick()
+        Using plots As New frmPlots()
+            Call New Modal({record}).Run(Sub() plots.OpenToolStripMenuItem.PerformClick())
+            Assert.Equal("File: " & record, plots.TSSFileName.Text)
+        End Using
+        Main.cmdProcess.PerformClick()
+        Main.chkRecord.Checked = False
+
+        Dim lines = File.ReadAllLines(record)
+        Assert.StartsWith("SampleID,", lines(0))
+        Assert.Equal({"1", "2"}, lines.Skip(1).Select(Function(l) l.Split(","c)(0)))
+    End Sub
+
     <Theory, InlineData(False), InlineData(True)>
     Public Sub BatchWritesRowsWithAPairAndNamesTheSkippedLine(formatChecker As Boolean)
         Dim output = Path.Combine(Dir, "batch-out.txt")
