@@ -135,7 +135,8 @@ Partial Friend Class CO2calcMain
             .Title = "Output CO2App File"
             .Filter = "Text File (*.txt)|*.txt"
             .FilterIndex = 1
-            .ShowDialog()
+            ' A cancelled dialog opens no file.
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
 
             varsCO2App.FormFileIn = .FileName
         End With
@@ -162,7 +163,7 @@ Partial Friend Class CO2calcMain
         varsCO2App.Pts = 0
         Exit Sub
 ErrorHandler:    'General error handler for this sub
-
+        MsgBox(Err.Description, MsgBoxStyle.Critical, "Output CO2App File")
     End Sub
 
     Private Sub FormFileClose()

@@ -207,7 +207,7 @@ GetDateLLErr:
 		
 		lastpos = pos + 1
 		pos = InStr(lastpos + 1, sTemp, "|")
-		PressureOut = Val(Mid(sTemp, lastpos, pos))
+		PressureOut = Val(Mid(sTemp, lastpos))
 		
 		Exit Sub
 ParseExportOptionsErr: 
@@ -353,8 +353,9 @@ ParseExportOptionsErr:
             LonDir = Mid$(InString, InstrEnd + 1, InStrStart - InstrEnd - 1)
 
             Dim j As Short
-            ' This passes over the two fields after E/W, and the next field is stored in Elev.
-            For j = 1 To 2 Step 1
+            ' This passes over the three fields after E/W (fix quality, satellites and horizontal
+            ' dilution), and the next field, the altitude, is stored in Elev.
+            For j = 1 To 3 Step 1
                 InstrEnd = InStrStart
                 InStrStart = InStr(InstrEnd + 1, InString, ",")
                 SubString = Mid$(InString, InstrEnd + 1, InStrStart - InstrEnd - 1)
@@ -416,7 +417,8 @@ ParseGGAErr:
             cdf.Title = "CO2calc Processed File"
             cdf.Filter = "Text File (*.txt)|*.txt|All Files (*.*)|*.*"
             cdf.FilterIndex = 1
-            cdf.ShowDialog()
+            ' A cancelled dialog keeps the name chosen before, so the result is checked.
+            If cdf.ShowDialog() <> DialogResult.OK Then Exit Sub
             inFile = cdf.FileName
             cdf = Nothing
             If inFile = "" Then Exit Sub
@@ -430,14 +432,17 @@ ParseGGAErr:
             SFD.Title = "Google Earth (KMZ) File"
             SFD.Filter = "KMZ File (*.kmz)|*.kmz"
             SFD.FileName = OutFileName
-            SFD.ShowDialog()
-            OutFileName = SFD.FileName
+            If SFD.ShowDialog() <> DialogResult.OK Then
+                FileClose(ProjNumI)
+                Exit Sub
+            End If
+            Dim KMZFileName As String = SFD.FileName
             SFD = Nothing
 
             ProjNumO = FreeFile()
-            ' The placemark file is always named doc.kml. The name picked in the save dialog is
-            ' not used after this line.
-            OutFileName = ParseFile(inFile, 1) & "doc.kml"
+            ' The placemark file is always named doc.kml, in the folder of the KMZ file picked in
+            ' the save dialog, where ZipKML packs it.
+            OutFileName = ParseFile(KMZFileName, 1) & "doc.kml"
 
             FileOpen(ProjNumO, OutFileName, OpenMode.Output)
 
@@ -466,15 +471,17 @@ ParseGGAErr:
                     Input(ProjNumI, InString)
                 Next
                 Input(ProjNumI, SampComment)
-                KMLPlacemark(ProjNumO, SampLat, SampLon, SampName)
+                ' Val reads the position with a period as the decimal separator, as it was written,
+                ' whatever the system's locale.
+                KMLPlacemark(ProjNumO, Val(SampLat), Val(SampLon), SampName)
             End While
             KMLTail(ProjNumO)
             FileClose(ProjNumI)
             FileClose(ProjNumO)
 
             'zip up
-            Dim bTemp As Boolean = ZipKML(ParseFile(inFile, 1), ParseFile(inFile, 2))
-            MsgBox("Conversion completed...", 0 + 64, "KML Output")
+            Dim bTemp As Boolean = ZipKML(ParseFile(KMZFileName, 1), ParseFile(KMZFileName, 2))
+            If bTemp Then MsgBox("Conversion completed...", 0 + 64, "KML Output")
 
         Catch MyErrAll As Exception
             ' Err.Description is also filled for exceptions caught by Catch. Both files are closed

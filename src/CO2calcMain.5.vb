@@ -30,7 +30,8 @@ Partial Friend Class CO2calcMain
                 .Title = "CO2calc Processed File"
                 .Filter = "Text File (*.txt)|*.txt"
                 .FilterIndex = 1
-                .ShowDialog()
+                ' A cancelled dialog keeps the name chosen before, so the result is checked.
+                If .ShowDialog() <> DialogResult.OK Then Exit Sub
                 SourceFileName = .FileName
             End With
             ' An empty name means nothing was chosen, so the routine stops before any output file
@@ -49,7 +50,8 @@ Partial Friend Class CO2calcMain
                 .Filter = "Shapefile (*.shp)|*.shp"
                 .FilterIndex = 1
                 .FileName = strOut
-                .ShowDialog()
+                ' Cancel writes nothing, not even under the default name.
+                If .ShowDialog() <> DialogResult.OK Then Exit Sub
                 strOut = .FileName
             End With
             SampleRecs = Nothing
@@ -85,7 +87,8 @@ Partial Friend Class CO2calcMain
             Do While Not EOF(outTXT)
                 ' A row that fails to parse is dropped without a message. If it fails before
                 ' Frecno is incremented, it is not counted either. Field values that were not
-                ' overwritten keep the previous row's contents.
+                ' overwritten keep the previous row's contents. The rest of its line is passed
+                ' over, so the next row is read from its own first field.
                 Try
                     ' The field index restarts at 0 for every row, so each sample overwrites the
                     ' same 46 slots.
@@ -155,6 +158,7 @@ Partial Friend Class CO2calcMain
                     NRec = Frecno + 1
                     WriteShapeRecords(SHP, SHX, DBFNum, NRec, SampHeadRec, SampleRecs, varsCO2App.SampLon, varsCO2App.SampLat)
                 Catch
+                    If Not EOF(outTXT) Then LineInput(outTXT)
                 End Try
             Loop
             WriteShapeTails("", strOut, SHP, SHX, DBFNum, Frecno + 1, Xmin, Xmax, Ymin, Ymax, CenterX, CenterY, SampHeadRec)

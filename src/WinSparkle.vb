@@ -14,7 +14,7 @@ Public Class WinSparkle
     End Function
 
     <DllImport("WinSparkle.dll")> _
-    Public Shared Function win_sparkle_set_appcast_url(ByRef url As String) As Byte
+    Public Shared Function win_sparkle_set_appcast_url(url As String) As Byte
     End Function
 
     <DllImport("WinSparkle.dll")> _

@@ -20,8 +20,9 @@ Friend Class dlgChecker
 
         ' reads the test lines from DataFileIn and adds them to the Grid (initially)
 
+        Dim sr As IO.StreamReader = Nothing
         Try
-            Dim sr As New IO.StreamReader(FileIn)
+            sr = New IO.StreamReader(FileIn)
             Dim i As Int16 = 0
             ' The loop runs for i from 0 through nRecs, so up to nRecs + 1 lines are shown; with
             ' 5, six lines.
@@ -36,11 +37,14 @@ Friend Class dlgChecker
             sr.Close()
 
         Catch f As Exception
-            ' Every exception, not only a missing file, lands here and skips ShowDialog.
-            MsgBox("File not found", MsgBoxStyle.Critical, "File Error")
+            ' Every exception, not only a missing file, lands here: the file is closed, the
+            ' error shown, and ShowDialog skipped, so Readtest returns False.
+            If sr IsNot Nothing Then sr.Close()
+            MsgBox(f.Message, MsgBoxStyle.Critical, "File Error")
             Exit Function
         End Try
         ShowDialog()
+        Readtest = True
 
     End Function
 
@@ -62,8 +66,9 @@ Friend Class dlgChecker
         DataGridView1.Rows.Clear()
         ' Lets the cleared grid repaint before the file is read again.
         System.Windows.Forms.Application.DoEvents()
+        Dim sr As IO.StreamReader = Nothing
         Try
-            Dim sr As New IO.StreamReader(DataFileIn)
+            sr = New IO.StreamReader(DataFileIn)
             Dim i As Int16 = 0
             While Not sr.Peek() = -1 And i <= nRecs
 
@@ -76,7 +81,8 @@ Friend Class dlgChecker
             sr.Close()
 
         Catch f As Exception
-            MsgBox("File not found", MsgBoxStyle.Critical, "File Error")
+            If sr IsNot Nothing Then sr.Close()
+            MsgBox(f.Message, MsgBoxStyle.Critical, "File Error")
             Exit Sub
         End Try
 

@@ -5,6 +5,11 @@ Public Class dlgPreferences
     ''' combination checks.
     ''' </summary>
     Dim Initialize As Boolean = True
+    ''' <summary>
+    ''' The choices as they stood when the dialog opened. The handlers apply each change at once,
+    ''' so Cancel puts these back.
+    ''' </summary>
+    Dim Earlier() As Short
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         'get user selections
@@ -33,7 +38,10 @@ Public Class dlgPreferences
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
 
-        'ensure the old settings are saved
+        'put the old settings back on CO2calcMain and ensure they are saved
+        varsCO2App.WhichKs = Earlier(0) : varsCO2App.WhoseKSO4 = Earlier(1) : varsCO2App.pHScale = Earlier(2)
+        varsCO2App.whichB = Earlier(3) : varsCO2App.WhoseFlux = Earlier(4) : varsCO2App.WhichWSUnits = Earlier(5)
+        CO2calcMain.Initiate()
         SaveSetting("MyApp", "Preferences", "WhichKs", CStr(Val(varsCO2App.WhichKs)))
         SaveSetting("MyApp", "Preferences", "WhichKSO4", CStr(Val(varsCO2App.WhoseKSO4)))
         SaveSetting("MyApp", "Preferences", "pHScale", CStr(Val(varsCO2App.pHScale)))
@@ -70,6 +78,7 @@ Public Class dlgPreferences
         Next i
 
         'put current settings as current selections
+        Earlier = New Short() {varsCO2App.WhichKs, varsCO2App.WhoseKSO4, varsCO2App.pHScale, varsCO2App.whichB, varsCO2App.WhoseFlux, varsCO2App.WhichWSUnits}
         Kcombo.SelectedIndex = varsCO2App.WhichKs - 1
         ' Each stored value must lie between 1 and the item count of its combo. Otherwise the
         ' SelectedIndex assignment throws.

@@ -43,9 +43,10 @@ Partial Public Class frmPlots
 
     Public Function ReadPlotData() As Boolean
         Dim ifound As Int16 = 0
+        Dim fstream As System.IO.StreamReader = Nothing
         Try
             nrec = 0
-            Dim fstream As New System.IO.StreamReader(PlotFileName)
+            fstream = New System.IO.StreamReader(PlotFileName)
             Dim sdatarow As String = ""
             Dim values() As String
             ' This is set only after the reader opens, so the handler can tell an open failure
@@ -59,7 +60,7 @@ Partial Public Class frmPlots
             Dim flen As Long = filelinecount.Length
             ' The row capacity is estimated at one row per 400 bytes of file size. A 40,000-byte
             ' file gives nlines = 100, so there is room for rows 0 to 100. A file with more data
-            ' rows than that raises in the loop and is reported as "Error reading data".
+            ' rows, such as one of shorter rows, doubles the room when it is full.
             Dim nlines As Long = flen / 400
             ReDim CO2CalcData(43, nlines)
 
@@ -69,6 +70,7 @@ Partial Public Class frmPlots
                 Dim iOutput, iInput As Int16
                 iOutput = 0
 
+                If nrec > UBound(CO2CalcData, 2) Then ReDim Preserve CO2CalcData(43, 2 * nrec)
                 ' Column 0 holds the record's position in the file, not a value read from it.
                 CO2CalcData(iOutput, nrec) = nrec
                 ' File fields 4 to 46 become columns 1 to 43. The first four fields are skipped. A
@@ -88,6 +90,8 @@ Partial Public Class frmPlots
             Return True
 
         Catch
+            ' A row that cannot be read leaves the file open, so it is closed here.
+            If fstream IsNot Nothing Then fstream.Close()
             If ifound = 0 Then
                 MsgBox("File not found", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "File Error")
             Else
@@ -108,17 +112,21 @@ Partial Public Class frmPlots
         Try
 
             ' In VB these arrays get nrec + 1 elements, one per record.
-            Dim yvalue, xvalue(nrec), yvalues(nrec), ymin, ymax As Double
+            Dim yvalue, xvalue(nrec), yvalues(nrec), ymin, ymax, xmin, xmax As Double
             Dim nrec2 As Int64
             Dim LBchecked As Int16
-            ' The sentinels sit outside typical values, so the first record replaces both.
+            ' The sentinels sit outside typical values, so the first record replaces them.
             ymin = 999999
             ymax = -999999
+            xmin = 999999
+            xmax = -999999
             For nrec2 = 0 To nrec
                 For LBchecked = 0 To 43
                     If LBchecked = LB1Item Then
                         yvalue = CO2CalcData(LBchecked, nrec2)
                         xvalue(nrec2) = CO2CalcData(LBchecked, nrec2)
+                        If xvalue(nrec2) < xmin Then xmin = xvalue(nrec2)
+                        If xvalue(nrec2) > xmax Then xmax = xvalue(nrec2)
                     End If
                     If LBchecked = LB2Item Then
                         yvalues(nrec2) = CO2CalcData(LBchecked, nrec2)
@@ -129,8 +137,8 @@ Partial Public Class frmPlots
             Next
 
             ScatterGraph1.ClearData()
-            ' The X range spans the record indices 0 to nrec, which is the span of column 0.
-            ScatterGraph1.XAxes(0).Range = New Range(0, nrec)
+            ' Each range spans the values of its column; for column 0 that is 0 to nrec.
+            ScatterGraph1.XAxes(0).Range = New Range(xmin, xmax)
             ScatterGraph1.YAxes(0).Range = New Range(ymin, ymax)
             ScatterGraph1.YAxes(0).Caption = yLabels(LB2Item)
             ScatterGraph1.XAxes(0).Caption = xLabels(LB1Item)
@@ -138,7 +146,7 @@ Partial Public Class frmPlots
 
             ScatterPlot1.PlotXY(xvalue, yvalues)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Plot Error")
         End Try
 
     End Sub
@@ -229,10 +237,9 @@ Partial Public Class frmPlots
             .Title = "Processed CO2calc File"
             .DefaultExt = "txt"
             .Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
-            .ShowDialog()
+            ' A cancelled dialog keeps the file read before.
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
 
-            ' If the dialog is cancelled, FileName is empty. The reader then fails before ifound
-            ' is set, so the user sees "File not found".
             PlotFileName = .FileName
         End With
         If ReadPlotData() = True Then

@@ -81,7 +81,9 @@ Module modKML
         ' An empty Snippet keeps the viewer from showing the start of the description under the
         ' name in the places list.
         PrintLine(fnOut, "        " & Chr(60) & "Snippet maxLines=" & Chr(34) & "2" & Chr(34) & Chr(62) & Chr(60) & "/Snippet" & Chr(62))
-        PrintLine(fnOut, "        " & Chr(60) & "name" & Chr(62) & Name & Chr(60) & "/name" & Chr(62))
+        ' Escape writes &, <, > and quotes in the name and the comment as entities, so the document
+        ' stays well formed.
+        PrintLine(fnOut, "        " & Chr(60) & "name" & Chr(62) & System.Security.SecurityElement.Escape(Name) & Chr(60) & "/name" & Chr(62))
         ' The same fixed address is written for every placemark, whatever the coordinates.
         PrintLine(fnOut, "        " & Chr(60) & "address" & Chr(62) & "Gulf of Mexico" & Chr(60) & "/address" & Chr(62))
         PrintLine(fnOut, "        " & Chr(60) & "description" & Chr(62))
@@ -129,15 +131,15 @@ Module modKML
         ' Time is written before date, separated by one space.
         PrintLine(fnOut, "            " & Chr(60) & "text" & Chr(62) & Chr(60) & "font color=" & Chr(34) & "#1400F0" & Chr(34) & " size=" & Chr(34) & "+1.5" & Chr(34) & Chr(62) & SampTime & " " & SampDate & Chr(60) & "/font" & Chr(62) & Chr(60) & "/text" & Chr(62))
         PrintLine(fnOut, "            " & Chr(60) & "img src=" & Chr(34) & "files/CO2Calc.png" & Chr(34) & " align=" & Chr(34) & "right" & Chr(34) & " width=" & Chr(34) & "70" & Chr(34) & " height=" & Chr(34) & "50" & Chr(34) & " /" & Chr(62) & Chr(60) & "br /" & Chr(62))
-        PrintLine(fnOut, "            " & Chr(60) & "text" & Chr(62) & Chr(60) & "font color=" & Chr(34) & "#1400F0" & Chr(34) & " size=" & Chr(34) & "+1.5" & Chr(34) & Chr(62) & SampComment & Chr(60) & "/font" & Chr(62) & Chr(60) & "/text" & Chr(62))
+        PrintLine(fnOut, "            " & Chr(60) & "text" & Chr(62) & Chr(60) & "font color=" & Chr(34) & "#1400F0" & Chr(34) & " size=" & Chr(34) & "+1.5" & Chr(34) & Chr(62) & System.Security.SecurityElement.Escape(SampComment) & Chr(60) & "/font" & Chr(62) & Chr(60) & "/text" & Chr(62))
         PrintLine(fnOut, "          " & Chr(60) & "/p" & Chr(62))
         PrintLine(fnOut, "          " & Chr(60) & "/body" & Chr(62))
         PrintLine(fnOut, "        " & Chr(60) & "/description" & Chr(62))
         ' LookAt sets where the viewer flies to when this placemark is opened. It does not affect
         ' where the icon is drawn.
         PrintLine(fnOut, "        " & Chr(60) & "LookAt" & Chr(62))
-        PrintLine(fnOut, "          " & Chr(60) & "longitude" & Chr(62) & Longitude & Chr(60) & "/longitude" & Chr(62))
-        PrintLine(fnOut, "          " & Chr(60) & "latitude" & Chr(62) & Latitude & Chr(60) & "/latitude" & Chr(62))
+        PrintLine(fnOut, "          " & Chr(60) & "longitude" & Chr(62) & Trim(Str(Longitude)) & Chr(60) & "/longitude" & Chr(62))
+        PrintLine(fnOut, "          " & Chr(60) & "latitude" & Chr(62) & Trim(Str(Latitude)) & Chr(60) & "/latitude" & Chr(62))
         PrintLine(fnOut, "          " & Chr(60) & "altitude" & Chr(62) & "0" & Chr(60) & "/altitude" & Chr(62))
         ' KML range is in metres, so the camera sits 20000 m from the point. Tilt 0 looks straight
         ' down and heading 0 faces north.
@@ -148,8 +150,9 @@ Module modKML
         PrintLine(fnOut, "        " & Chr(60) & "/LookAt" & Chr(62))
         PrintLine(fnOut, "        " & Chr(60) & "Point" & Chr(62))
         ' KML coordinates are longitude first, then latitude, then altitude. This is the reverse
-        ' of the parameter order, so swapping them moves the point.
-        PrintLine(fnOut, "          " & Chr(60) & "coordinates" & Chr(62) & Longitude & "," & Latitude & "," & "0" & Chr(60) & "/coordinates" & Chr(62))
+        ' of the parameter order, so swapping them moves the point. Str writes a period as the
+        ' decimal separator whatever the system's locale, as here and in LookAt.
+        PrintLine(fnOut, "          " & Chr(60) & "coordinates" & Chr(62) & Trim(Str(Longitude)) & "," & Trim(Str(Latitude)) & "," & "0" & Chr(60) & "/coordinates" & Chr(62))
         PrintLine(fnOut, "        " & Chr(60) & "/Point" & Chr(62))
         PrintLine(fnOut, "      " & Chr(60) & "/Placemark" & Chr(62))
     End Sub

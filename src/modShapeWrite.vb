@@ -275,6 +275,10 @@ Module modShapeWrite
             YMax = 9999999999.0#
             SrcFileRoot = Trim(Left(ParseFile(fName, 3), 8))
             ShpFile = ParseFile(fName, 1) & Prefix & ParseFile(fName, 3)
+            ' Binary mode does not truncate an existing file, so each is emptied first (see
+            ' WriteDBFOpen): no records of a longer earlier file remain after the new ones.
+            IO.File.Create(ShpFile & ".shp").Close()
+            IO.File.Create(ShpFile & ".shx").Close()
             lunShp = FreeFile()
             FileOpen(lunShp, ShpFile & ".shp", OpenMode.Binary, OpenAccess.Write)
             varsCO2App.ShpFileLen = 50
@@ -317,7 +321,7 @@ Module modShapeWrite
             MsgBox(Err.Description, MsgBoxStyle.Critical, "WriteShapeRecords")
         End Try
     End Sub
-    Public Function WriteDBFRecord(ByRef lunDBF As Short, ByRef nRecord As Short, ByRef DBHeader As DBFHeader, ByRef DBFields() As DBFField) As Boolean
+    Public Function WriteDBFRecord(ByRef lunDBF As Short, ByRef nRecord As Integer, ByRef DBHeader As DBFHeader, ByRef DBFields() As DBFField) As Boolean
         Dim FirstRec As Integer
         Dim DBFStr As String
         Dim nZero As Short
@@ -556,7 +560,7 @@ Module modShapeWrite
         End Try
     End Function
     '
-    Public Function WriteDBFClose(ByRef fName As String, ByRef lunDBF As Short, ByRef nRecords As Short, ByRef DBHeader As DBFHeader) As Boolean
+    Public Function WriteDBFClose(ByRef fName As String, ByRef lunDBF As Short, ByRef nRecords As Integer, ByRef DBHeader As DBFHeader) As Boolean
         Try
             WriteDBFClose = True
 
@@ -565,8 +569,7 @@ Module modShapeWrite
             FileClose(lunDBF)
             lunDBF = FreeFile()
             FileOpen(lunDBF, fName, OpenMode.Binary, OpenAccess.Write, OpenShare.Shared)
-            ' Position 5 is the record count at byte offset 4. Because nRecords is a Short, two
-            ' bytes are written, and the upper two keep the zero written by WriteDBFHeader.
+            ' Position 5 is the record count at byte offset 4, all four bytes of the Integer.
             FilePut(lunDBF, nRecords, 5)
             FileClose(lunDBF)
         Catch

@@ -2,7 +2,7 @@ Imports ComponentAce.Compression.ZipForge
 Imports System.IO
 Module modZip
 Function ZipKML(Folder As String, FileName As String) As Boolean
-' Any failure jumps to EarlyExit, which shows the error text in a message box.
+' Any failure jumps to EarlyExit, which shows the error text in a message box and returns False.
 On Error GoTo EarlyExit
 Dim zFile As ZipForge
     
@@ -29,9 +29,12 @@ Dim zFile As ZipForge
             RmDir(Folder & "\files")
             MsgBox("KML Output Completed OK", MsgBoxStyle.Exclamation, "KML Output")
          End With
+    ZipKML = True
     Exit Function
 EarlyExit:
     MsgBox(Err.Description)
+    ' An archive left open by the error is closed, so its file is released.
+    If zFile.Active Then zFile.CloseArchive()
 End Function
 
 End Module

@@ -13,11 +13,12 @@ Public Class ExportTests
     Private ReadOnly Lons As Double() = {-83.2, -83.1, -82.9}
     Private ReadOnly Lats As Double() = {27.5, 27.6, 27.8}
 
-    ' A processed file of three rows, made by the program's batch
+    ' A processed file of three rows, made by the program's batch; the first row's name and comment
+    ' hold characters that XML escapes
     Public Sub New()
         Dim input = Path.Combine(Dir, "in.txt")
         File.WriteAllLines(input, {"header", _
-            "1,A,10:00:00,06/01/2024,27.5,-83.2,35,25,0,1,10,10,1000,2300,2000,,,,400,10,a", _
+            "1,A&B,10:00:00,06/01/2024,27.5,-83.2,35,25,0,1,10,10,1000,2300,2000,,,,400,10,a & <b>", _
             "2,B,11:00:00,06/01/2024,27.6,-83.1,35,20,0,1,10,10,1000,2300,2000,,,,400,10,b", _
             "3,C,12:00:00,06/01/2024,27.8,-82.9,35,15,0,1,10,10,1000,2300,2000,,,,400,10,c"})
         varsCO2App.bBatch = True
@@ -25,30 +26,55 @@ Public Class ExportTests
         varsCO2App.bBatch = False
     End Sub
 
+    ' The open and the save dialog cancelled, then a KMZ written where it is asked for, on a system
+    ' whose numbers have a decimal comma.
     <Fact>
     Public Sub GoogleEarthPacksAPlacemarkPerRowWithThePictures()
-        Dim cancelled = New Modal({Nothing}).Run(Sub() Main.mnu4KML.PerformClick())
-        Assert.Empty(cancelled.Messages)
+        Dim chosen = Directory.CreateDirectory(Path.Combine(Dir, "chosen")).FullName
+        For Each answers In {New String() {Nothing}, New String() {Processed, Nothing}}
+            Assert.Empty(New Modal(answers).Run(Sub() Main.mnu4KML.PerformClick()).Messages)
+        Next
+        Assert.Empty(Directory.GetFiles(Dir, "*.k*"))
 
-        Dim shown = New Modal({Processed, Path.Combine(Dir, "chosen.kmz")}).Run(Sub() Main.mnu4KML.PerformClick())
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Dim shown As Modal
+        Try
+            shown = New Modal({Processed, Path.Combine(chosen, "gulf.kmz")}).Run(Sub() Main.mnu4KML.PerformClick())
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
 
         Assert.Equal({"KML Output Completed OK", "Conversion completed..."}, shown.Messages)
-        Using kmz = ZipFile.OpenRead(Path.Combine(Dir, "cruise.kmz"))
+        Using kmz = ZipFile.OpenRead(Path.Combine(chosen, "gulf.kmz"))
             Assert.Equal({"doc.kml", "files/CO2Calc.png", "files/CO2Calc48x48.ico"}, kmz.Entries.Select(Function(e) e.FullName).OrderBy(Function(n) n))
             Dim kml = New StreamReader(kmz.GetEntry("doc.kml").Open()).ReadToEnd()
+            Dim text = Xml.Linq.XDocument.Parse(kml).Root.Value
+            Assert.Contains("A&B", text)
+            Assert.Contains("a & <b>", text)
             For i = 0 To 2
                 Assert.Contains(String.Format(Globalization.CultureInfo.InvariantCulture, "<coordinates>{0},{1},0</coordinates>", Lons(i), Lats(i)), kml)
             Next
             Assert.Equal(3, kml.Split({"<Placemark>"}, StringSplitOptions.None).Length - 1)
         End Using
-        Assert.False(File.Exists(Path.Combine(Dir, "doc.kml")))
-        Assert.False(Directory.Exists(Path.Combine(Dir, "files")))
+        Assert.Equal({Path.Combine(chosen, "gulf.kmz")}, Directory.GetFileSystemEntries(chosen))
     End Sub
 
+    ' The save dialog cancelled, then the three rows written over a longer shapefile of the same
+    ' name, from a copy of the processed file with a row that cannot be read after the second.
     <Fact>
     Public Sub ShapefileWritesThreePointsTheirBoundsAndRecords()
         Dim shp = Path.Combine(Dir, "cruise.shp")
-        Dim shown = New Modal({Processed, shp}).Run(Sub() Main.mnu4ShapeFile.PerformClick())
+        Assert.Empty(New Modal({Processed, Nothing}).Run(Sub() Main.mnu4ShapeFile.PerformClick()).Messages)
+        Assert.False(File.Exists(shp))
+        For Each ext In {".shp", ".shx", ".dbf"}
+            File.WriteAllBytes(Path.ChangeExtension(shp, ext), New Byte(9999) {})
+        Next
+        Dim rows = File.ReadAllLines(Processed).ToList()
+        rows.Insert(3, rows(2).Replace(",35,", ",""x"","))
+        Dim source = Path.Combine(Dir, "with-bad-row.txt")
+        File.WriteAllLines(source, rows)
+        Dim shown = New Modal({source, shp}).Run(Sub() Main.mnu4ShapeFile.PerformClick())
 
         Assert.Equal({"Shapefile Output Completed OK", "Conversion completed..."}, shown.Messages)
         Dim b = File.ReadAllBytes(shp)
@@ -70,6 +96,12 @@ Public Class ExportTests
         Assert.Equal(1505 + 3 * 584 + 1, dbf.Length)
         Assert.Equal("         3", System.Text.Encoding.ASCII.GetString(dbf, 1505 + 2 * 584 + 1, 10))
         Assert.True(File.Exists(Path.ChangeExtension(shp, ".prj")))
+
+        ' More records than a Short counts
+        File.WriteAllLines(source, {rows(0)}.Concat(Enumerable.Repeat(rows(1), 32770)))
+        shown = New Modal({source, shp}).Run(Sub() Main.mnu4ShapeFile.PerformClick())
+        Assert.Equal({"Shapefile Output Completed OK", "Conversion completed..."}, shown.Messages)
+        Assert.Equal(32770, BitConverter.ToInt32(File.ReadAllBytes(Path.ChangeExtension(shp, ".dbf")), 4))
     End Sub
 
     ' Where ScatterPlot1 puts each (x, y) on a 200 x 100 page: True where the top of its diamond is.
@@ -99,14 +131,19 @@ Public Class ExportTests
         Return plots
     End Function
 
+    ' A cancelled File > Open keeps the file read before; X columns other than Sample span their values.
     <Fact>
     Public Sub PlotDataDrawsEachRowInThePHRange()
         Dim pH = ProcessedpH()
         Using plots = OpenAndPlotpH()
+            Assert.Empty(New Modal({Nothing}).Run(Sub() plots.OpenToolStripMenuItem.PerformClick()).Messages)
             Assert.Equal("File: " & Processed, plots.TSSFileName.Text)
             Assert.Equal(pH.Min(), plots.YAxis1.Range.Minimum)
             Assert.Equal(pH.Max(), plots.YAxis1.Range.Maximum)
             Assert.Equal({True, True, True}, PointsDrawn(plots, {0, 1, 2}, pH))
+            plots.ListBox1.SelectedIndex = 1
+            plots.plotDataButton.PerformClick()
+            Assert.Equal({True, True, True}, PointsDrawn(plots, Lats, pH))
         End Using
     End Sub
 
@@ -163,17 +200,20 @@ Public Class ExportTests
         End Using
     End Sub
 
+    ' A missing file and a bad row are reported; a file of short rows (under 400 bytes each) is read.
     <Fact>
     Public Sub PlotFileThatCannotBeReadIsReported()
         Dim bad = Path.Combine(Dir, "bad.txt")
         File.WriteAllLines(bad, {"header", "1,2,3"})
+        Dim shortRows = Path.Combine(Dir, "short.txt")
+        File.WriteAllLines(shortRows, {"header"}.Concat(Enumerable.Repeat("1,A,t,d" & String.Concat(Enumerable.Repeat(",1", 43)), 20)))
         Using plots As New frmPlots()
-            For Each c In {({Path.Combine(Dir, "missing.txt"), "File not found"}), ({bad, "Error reading data"})}
+            For Each c In {({Path.Combine(Dir, "missing.txt"), "File not found"}), ({bad, "Error reading data"}), ({shortRows, Nothing})}
                 plots.GetType().GetField("PlotFileName", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(plots, c(0))
-                Dim read As Boolean = True
+                Dim read As Boolean = c(1) IsNot Nothing
                 Dim shown = New Modal().Run(Sub() read = plots.ReadPlotData())
-                Assert.False(read)
-                Assert.Equal(c(1), Assert.Single(shown.Messages))
+                Assert.Equal(c(1) Is Nothing, read)
+                Assert.Equal(If(c(1) Is Nothing, {}, {c(1)}), shown.Messages)
             Next
         End Using
     End Sub

@@ -142,6 +142,24 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub PreferencesOKKeepsAndSavesAChoiceAndCancelPutsTheEarlierOneBack()
+        Try
+            For Each pressed In {"Cancel", "OK"}
+                Main.butSelectParams.PerformClick()
+                Dim prefs = Application.OpenForms.OfType(Of dlgPreferences)().Single()
+                prefs.KHSO4combo.SelectedIndex = 1
+                If pressed = "OK" Then prefs.OK_Button.PerformClick() Else prefs.Cancel_Button.PerformClick()
+                Dim want = If(pressed = "OK", 2, 1)
+                Assert.Equal(want, varsCO2App.WhoseKSO4)
+                Assert.Equal(CStr(want), GetSetting("MyApp", "Preferences", "WhichKSO4"))
+                Assert.Equal(varsCO2App.khso4opt(want), CO2calc.My.MyProject.Forms.CO2calcMain.lblKHSO4.Text)
+            Next
+        Finally
+            DeleteSetting("MyApp", "Preferences")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SampleKeepsTypedDateTimeAndPositionWithZerosAndTakesNowForEmptyBoxes()
         Main.txtDate.Text = "10/05/2020"
         Main.txtTime.Text = "10:05:00"

@@ -34,7 +34,10 @@ Friend Class Modal
             ElseIf f.GetType().Name = "DialogForm" Then
                 Dim path = Paths.Dequeue()
                 If path IsNot Nothing Then
-                    CType(f.GetType().GetField("owner", Hidden).GetValue(f), FileDialog).FileName = path
+                    Dim owner = CType(f.GetType().GetField("owner", Hidden).GetValue(f), FileDialog)
+                    owner.FileName = path
+                    ' As Mono's OK button does, so that closing the dialog does not cancel it
+                    GetType(FileDialog).GetField("disable_form_closed_event", Hidden).SetValue(owner, True)
                     f.DialogResult = DialogResult.OK
                 Else
                     f.Close()
