@@ -65,11 +65,10 @@ Partial Friend Class CO2calcMain
 
             tabResults.TabPages.Item(1).Enabled = False
 
-            ' Chr(176) is the degree sign and Chr(34) the double quote. Latitude gets two degree
-            ' digits (up to 90) and longitude three (up to 180), giving a mask such as
-            ' ##°##'##.####".
-            txtLatitude.Mask = "##" & Chr(176) & "##'##.####" & Chr(34)
-            txtLongitude.Mask = "###" & Chr(176) & "##'##.####" & Chr(34)
+            ' Latitude gets two degree digits (up to 90) and longitude three (up to 180), giving a
+            ' mask such as ##°##'##.####".
+            txtLatitude.Mask = "##" & degreeSym & "##'##.####" & ControlChars.Quote
+            txtLongitude.Mask = "###" & degreeSym & "##'##.####" & ControlChars.Quote
             txtDate.Mask = "##/##/####"
             txtTime.Mask = "##:##:##"
             ' Under Mono, setting Mask makes a new mask provider without the designer's ResetOnPrompt,

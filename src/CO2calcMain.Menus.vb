@@ -58,7 +58,7 @@ Partial Class CO2calcMain
         SampComment = txtComment.Text
         Exit Sub
 GetDateLLErr:
-        If Err.Number Then MsgBox(Err.Description, 0 + 16, "GetDateLL")
+        If Err.Number Then MsgBox(Err.Description, MsgBoxStyle.Critical, "GetDateLL")
         Exit Sub
 
 
@@ -99,8 +99,8 @@ GetDateLLErr:
     End Sub
     Public Sub mnu2DMS_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnu2DMS.Click
         bDMS = True
-        Me.txtLatitude.Mask = "##" + CStr(Chr(176)) + "##'##.####" & ControlChars.Quote
-        Me.txtLongitude.Mask = "###" + CStr(Chr(176)) + "##'##.####" & ControlChars.Quote
+        Me.txtLatitude.Mask = "##" + degreeSym + "##'##.####" & ControlChars.Quote
+        Me.txtLongitude.Mask = "###" + degreeSym + "##'##.####" & ControlChars.Quote
         Me.txtLatitude.ResetOnPrompt = False
         Me.txtLongitude.ResetOnPrompt = False
         Me.mnu2DMS.Checked = True
@@ -118,8 +118,8 @@ GetDateLLErr:
     End Sub
     Private Sub optDMS_Click()
         bDMS = True
-        Me.txtLatitude.Mask = "##" + CStr(Chr(176)) + "##'##.####" & ControlChars.Quote
-        Me.txtLongitude.Mask = "###" + CStr(Chr(176)) + "##'##.####" & ControlChars.Quote
+        Me.txtLatitude.Mask = "##" + degreeSym + "##'##.####" & ControlChars.Quote
+        Me.txtLongitude.Mask = "###" + degreeSym + "##'##.####" & ControlChars.Quote
     End Sub
     Public Sub mnu2Knots_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnu2Knots.Click
         ' WhichWSUnits uses 1 for m/sec and 2 for knots.
@@ -481,12 +481,12 @@ ParseGGAErr:
 
             'zip up
             Dim bTemp As Boolean = ZipKML(ParseFile(KMZFileName, 1), ParseFile(KMZFileName, 2))
-            If bTemp Then MsgBox("Conversion completed...", 0 + 64, "KML Output")
+            If bTemp Then MsgBox("Conversion completed...", MsgBoxStyle.Information, "KML Output")
 
         Catch MyErrAll As Exception
             ' Err.Description is also filled for exceptions caught by Catch. Both files are closed
             ' so that their file numbers are released.
-            MsgBox(Err.Description, 0 + 64, "KML Output")
+            MsgBox(Err.Description, MsgBoxStyle.Information, "KML Output")
             FileClose(ProjNumI)
             FileClose(ProjNumO)
         End Try

@@ -165,9 +165,9 @@ Partial Friend Class CO2calcMain
             ' FileClose with no argument closes every file opened through FileOpen, including the
             ' shapefile handles.
             FileClose()
-            MsgBox("Conversion completed...", MsgBoxStyle.OkOnly + MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Shapefile Output")
+            MsgBox("Conversion completed...", MsgBoxStyle.Information, "Shapefile Output")
         Catch
-            MsgBox(Err.Description, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "WriteShapeFile")
+            MsgBox(Err.Description, MsgBoxStyle.Critical, "WriteShapeFile")
             FileClose(outTXT)
             FileClose(SHP)
             FileClose(SHX)

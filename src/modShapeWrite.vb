@@ -408,16 +408,16 @@ Module modShapeWrite
         Try
             ' The file code and file length are written big-endian through LittleBig. The version,
             ' shape type and bounds are written as the structure holds them.
-            Call LittleBig(9994, ShpHeader.FileCode1, ShpHeader.FileCode2, ShpHeader.FileCode3, ShpHeader.FileCode4)
+            Call LittleBig(ShpFileCode, ShpHeader.FileCode1, ShpHeader.FileCode2, ShpHeader.FileCode3, ShpHeader.FileCode4)
             ShpHeader.Unused4 = 0
             ShpHeader.Unused8 = 0
             ShpHeader.Unused12 = 0
             ShpHeader.Unused16 = 0
             ShpHeader.Unused20 = 0
             Call LittleBig(ShpFileLen, ShpHeader.FileLen1, ShpHeader.FileLen2, ShpHeader.FileLen3, ShpHeader.FileLen4)
-            ShpHeader.Ver = 1000
+            ShpHeader.Ver = ShpVer
             ' Shape type 1 is Point, and it must match the type written in each record.
-            ShpHeader.ShapeType = 1
+            ShpHeader.ShapeType = ShpFileType
             ShpHeader.XMin = XMin
             ShpHeader.XMax = XMax
             ShpHeader.YMin = YMin
@@ -448,9 +448,9 @@ Module modShapeWrite
             Call LittleBig(nRecord, ShpRecHeader.RecNu1, ShpRecHeader.RecNu2, ShpRecHeader.RecNu3, ShpRecHeader.RecNu4)
             ' Content length is in 16-bit words. A 4-byte shape type plus two 8-byte doubles is 20
             ' bytes, or 10 words.
-            Call LittleBig(10, ShpRecHeader.ConLen1, ShpRecHeader.ConLen2, ShpRecHeader.ConLen3, ShpRecHeader.ConLen4)
+            Call LittleBig(ShpContentLen, ShpRecHeader.ConLen1, ShpRecHeader.ConLen2, ShpRecHeader.ConLen3, ShpRecHeader.ConLen4)
             FilePut(lun, ShpRecHeader, FileLoc)
-            ShpRecord.ShapeType = 1
+            ShpRecord.ShapeType = ShpFileType
             ShpRecord.x = x
             ShpRecord.y = y
             FilePut(lun, ShpRecord)
@@ -471,7 +471,7 @@ Module modShapeWrite
             Offset = nRecord * 14 + 36
             FileLoc = 100 + (nRecord - 1) * 8 + 1
             Call LittleBig(Offset, ShxRec.Offset1, ShxRec.Offset2, ShxRec.Offset3, ShxRec.Offset4)
-            Call LittleBig(10, ShxRec.ConLen1, ShxRec.ConLen2, ShxRec.ConLen3, ShxRec.ConLen4)
+            Call LittleBig(ShpContentLen, ShxRec.ConLen1, ShxRec.ConLen2, ShxRec.ConLen3, ShxRec.ConLen4)
             FilePut(lun, ShxRec, FileLoc)
         Catch
             MsgBox(Err.Description, MsgBoxStyle.Critical, "WriteShxRecord")
