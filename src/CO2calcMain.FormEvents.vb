@@ -47,8 +47,7 @@ Partial Friend Class CO2calcMain
 
     Private Sub CO2AppMain_Load(eventSender As Object, eventArgs As EventArgs) Handles MyBase.Load
         Try
-            Dim bisWS As Boolean
-            bisWS = callingWS()
+            callingWS()
 
             'set initial conditions
 

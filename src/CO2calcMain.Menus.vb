@@ -15,14 +15,14 @@ Partial Class CO2calcMain
         If txtDate.MaskedTextProvider.AssignedEditPositionCount = 0 Then
             ' When nothing was typed into the date box, today's date is used and shown so the
             ' sample always gets a date; a typed date is kept.
-            SampDate = CStr(Format(Now, "Short Date"))
+            SampDate = Format(Now, "Short Date")
             txtDate.Text = SampDate
         Else
             SampDate = txtDate.Text
         End If
         If txtTime.MaskedTextProvider.AssignedEditPositionCount = 0 Then
             ' Same rule for time, using a 24-hour clock so that times after noon keep their order.
-            SampTime = CStr(Format(Now, "HH:mm:ss"))
+            SampTime = Format(Now, "HH:mm:ss")
             txtTime.Text = SampTime
         Else
             SampTime = txtTime.Text
@@ -269,8 +269,8 @@ ParseExportOptionsErr:
                     If InstLine Is Nothing Then Exit Do
                     ParseReturn = "" 'creates empty string ParseReturn
                     If InStr(1, InstLine, "GGA", CompareMethod.Binary) Then
-                        Dim nGGAStart As String
-                        Dim nGGAend As String
+                        Dim nGGAStart As Integer
+                        Dim nGGAend As Integer
                         nGGAStart = InStr(1, InstLine, "GGA", CompareMethod.Binary)
                         ' ReadLine removes only the "\n" line ending, so the CR stays and marks
                         ' the end of the sentence. A line without a CR gives Mid a negative
@@ -289,7 +289,7 @@ ParseExportOptionsErr:
                 Loop
                 Application.DoEvents()
             Finally
-                If Not comPort Is Nothing Then DirectCast(comPort, IDisposable).Dispose()
+                If Not comPort Is Nothing Then comPort.Dispose()
             End Try
         Else
             'turn GPS off
@@ -336,7 +336,7 @@ ParseExportOptionsErr:
             ' Latitude comes as ddmm.mmmm. For example, "4807.038" gives 48 + 7.038/60 = 48.1173
             ' degrees.
             Lat = Val(Microsoft.VisualBasic.Left(SubString, 2)) + _
-            Val((CDbl(Mid$(SubString, 3)) / 60))
+            CDbl(Mid$(SubString, 3)) / 60
             InstrEnd = InStrStart
             InStrStart = InStr(InstrEnd + 1, InString, ",")
             LatDir = Mid$(InString, InstrEnd + 1, InStrStart - InstrEnd - 1)
@@ -347,7 +347,7 @@ ParseExportOptionsErr:
             ' Longitude comes as dddmm.mmmm. For example, "01131.000" gives 11 + 31/60 = 11.5167
             ' degrees.
             Lon = Val(Microsoft.VisualBasic.Left(SubString, 3)) + _
-            Val(CDbl(Mid$(SubString, 4)) / 60)
+            CDbl(Mid$(SubString, 4)) / 60
             InstrEnd = InStrStart
             InStrStart = InStr(InstrEnd + 1, InString, ",")
             LonDir = Mid$(InString, InstrEnd + 1, InStrStart - InstrEnd - 1)
@@ -373,14 +373,9 @@ ParseExportOptionsErr:
             End If
 
         Catch
-
             ' Any parse failure, such as an empty position field when there is no fix, exits
             ' without a message. Outputs already assigned keep their new values.
-            GoTo ParseGGAErr
         End Try
-        Exit Sub
-ParseGGAErr:
-        Exit Sub
 
     End Sub
 
@@ -449,7 +444,7 @@ ParseGGAErr:
             Dim InString As String = ""
             ' The first line is read and discarded before any records, so it is not treated as a
             ' sample.
-            Dim sTemp As String = LineInput(ProjNumI)
+            LineInput(ProjNumI)
             KMLHead(ProjNumO)
             While Not EOF(ProjNumI)
                 'get a line into a string
@@ -480,8 +475,7 @@ ParseGGAErr:
             FileClose(ProjNumO)
 
             'zip up
-            Dim bTemp As Boolean = ZipKML(ParseFile(KMZFileName, 1), ParseFile(KMZFileName, 2))
-            If bTemp Then MsgBox("Conversion completed...", MsgBoxStyle.Information, "KML Output")
+            If ZipKML(ParseFile(KMZFileName, 1), ParseFile(KMZFileName, 2)) Then MsgBox("Conversion completed...", MsgBoxStyle.Information, "KML Output")
 
         Catch MyErrAll As Exception
             ' Err.Description is also filled for exceptions caught by Catch. Both files are closed

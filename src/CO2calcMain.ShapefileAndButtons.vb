@@ -10,14 +10,14 @@ Partial Friend Class CO2calcMain
 
 #Region "DBFWriter Routine"
     Private Sub mnu4ShapeFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu4ShapeFile.Click
-        Dim SHP As Short, SHX As Short, DBFNum As Short, SourceFileName As String, MyDialog As System.Windows.Forms.OpenFileDialog
-        Dim Yes As Short, strLoad As String, strOut As String, MyDialog2 As System.Windows.Forms.SaveFileDialog, Success As Boolean
+        Dim SHP As Short, SHX As Short, DBFNum As Short, SourceFileName As String
+        Dim strLoad As String, strOut As String, Success As Boolean
         ' Starting at -1 makes the first written record 0, so Frecno + 1 is always the number of
         ' rows that reached the write. For example, three good rows leave Frecno at 2, and the
         ' tail receives 3.
         Dim Frecno As Long = -1
         Dim CenterY As Double, CenterX As Double, Xmax As Double, Xmin As Double, Ymin As Double, Ymax As Double
-        Dim TimeSt As String, Counter1 As Short, counter As Short
+        Dim Counter1 As Short, counter As Short
         Dim MyBox As Short, NRec As Integer, SampleRecs As varsCO2App.DBFField(), outTXT As Short
         Dim SampNum As Integer
         ' Open shapefile header record types.
@@ -25,8 +25,7 @@ Partial Friend Class CO2calcMain
         SampleRecs = Nothing
         Try
             SourceFileName = ""
-            MyDialog = CDFormatOpen
-            With MyDialog
+            With CDFormatOpen
                 .Title = "CO2calc Processed File"
                 .Filter = "Text File (*.txt)|*.txt"
                 .FilterIndex = 1
@@ -37,15 +36,12 @@ Partial Friend Class CO2calcMain
             ' An empty name means nothing was chosen, so the routine stops before any output file
             ' is created.
             If SourceFileName = "" Then Exit Sub
-            Yes = 1
-            strLoad = ParseFile(SourceFileName, Yes)
-            Yes = 3
-            strOut = ParseFile(SourceFileName, Yes)
+            strLoad = ParseFile(SourceFileName, 1)
+            strOut = ParseFile(SourceFileName, 3)
             ' The default shapefile name is built from two parts of the source path, with a .shp
             ' extension.
             strOut = strLoad & strOut & ".shp"
-            MyDialog2 = SaveFileDlg
-            With MyDialog2
+            With SaveFileDlg
                 .Title = "Shapefile"
                 .Filter = "Shapefile (*.shp)|*.shp"
                 .FilterIndex = 1
@@ -66,7 +62,7 @@ Partial Friend Class CO2calcMain
             outTXT = FreeFile()
             FileOpen(outTXT, SourceFileName, OpenMode.Input)
             ' Consumes the first line, the column header, so that Input starts on the data rows.
-            TimeSt = LineInput(outTXT)
+            LineInput(outTXT)
             ' The starting extremes lie far outside any latitude or longitude, so the first sample
             ' sets all four bounds.
             Ymin = 9.9999999999E+9
@@ -181,16 +177,13 @@ Partial Friend Class CO2calcMain
     End Sub
 
     Private Sub cmdProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProcess.Click
-        Dim status As Boolean
-
         ' Tab 0 is single-sample mode. bBatch must be set before ComputeMain runs, and empty paths
         ' are passed because nothing is read from files.
         If tabMode.SelectedIndex = 0 Then
             varsCO2App.bBatch = False
             GetDateLL()
-            status = ComputeMain("", "")
             ' The view switches to the results tabs only when the computation reports success.
-            If (status) Then
+            If ComputeMain("", "") Then
                 tabMode.SelectedIndex = 0
                 tabIO.SelectedIndex = 1
                 tabResults.SelectedIndex = 0
@@ -212,7 +205,6 @@ Partial Friend Class CO2calcMain
 
 #Region "imported code"
     Private Sub chkRecord_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRecord.CheckedChanged
-        Dim strFormat As String
         If chkRecord.Checked Then
             FormFileIn = ""
             Dim openDlg As New SaveFileDialog
@@ -236,8 +228,7 @@ Partial Friend Class CO2calcMain
                 ' identifiers, latitude, longitude, 37 values, four flux values, five settings,
                 ' then the comment. Adding or moving a column shifts every field after it in the
                 ' shapefile.
-                strFormat = RecordHeader
-                PrintLine(fnSaveFile, strFormat)
+                PrintLine(fnSaveFile, RecordHeader)
             Else
                 varsCO2App.bRecord = False
             End If

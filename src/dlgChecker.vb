@@ -6,12 +6,11 @@ Friend Class dlgChecker
     Public Function Readtest(ByVal FileIn As String, _
                              ByVal nRecords As Long) As Boolean
 
-        Const c As Char = ","
         Dim LineIn As String
         DataFileIn = FileIn
 
         ' A value outside the control's 0 to 100 range throws here, outside the Try.
-        numLines.Value = CDec(nRecords)
+        numLines.Value = nRecords
         nRecords = CLng(numLines.Value)
         nRecs = nRecords
         Dim vars As String()
@@ -58,7 +57,6 @@ Friend Class dlgChecker
 
     Private Sub butUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butUpdate.Click
 
-        Const c As Char = ","
         Dim LineIn As String
         nRecs = CLng(numLines.Value)
         Dim vars As String()

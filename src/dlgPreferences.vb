@@ -22,13 +22,13 @@ Public Class dlgPreferences
         varsCO2App.WhoseFlux = Fluxcombo.SelectedIndex + 1
         varsCO2App.WhichWSUnits = WSUnitscombo.SelectedIndex + 1
         ' save the settings
-        SaveSetting("MyApp", "Preferences", "WhichKs", CStr(Val(varsCO2App.WhichKs)))
-        SaveSetting("MyApp", "Preferences", "WhichKSO4", CStr(Val(varsCO2App.WhoseKSO4)))
-        SaveSetting("MyApp", "Preferences", "pHScale", CStr(Val(varsCO2App.pHScale)))
+        SaveSetting("MyApp", "Preferences", "WhichKs", CStr(varsCO2App.WhichKs))
+        SaveSetting("MyApp", "Preferences", "WhichKSO4", CStr(varsCO2App.WhoseKSO4))
+        SaveSetting("MyApp", "Preferences", "pHScale", CStr(varsCO2App.pHScale))
         ' The key is written as "WhickB". Whatever reads this setting must use the same string.
-        SaveSetting("MyApp", "Preferences", "WhickB", CStr(Val(varsCO2App.whichB)))
-        SaveSetting("MyApp", "Preferences", "WhoseFlux", CStr(Val(varsCO2App.WhoseFlux)))
-        SaveSetting("MyApp", "Preferences", "WhichWSUnits", CStr(Val(varsCO2App.WhichWSUnits)))
+        SaveSetting("MyApp", "Preferences", "WhickB", CStr(varsCO2App.whichB))
+        SaveSetting("MyApp", "Preferences", "WhoseFlux", CStr(varsCO2App.WhoseFlux))
+        SaveSetting("MyApp", "Preferences", "WhichWSUnits", CStr(varsCO2App.WhichWSUnits))
         ' The handlers have already applied each change to varsCO2App and the main window. These
         ' lines copy the same values again and persist them.
         DialogResult = DialogResult.OK
@@ -42,12 +42,12 @@ Public Class dlgPreferences
         varsCO2App.WhichKs = Earlier(0) : varsCO2App.WhoseKSO4 = Earlier(1) : varsCO2App.pHScale = Earlier(2)
         varsCO2App.whichB = Earlier(3) : varsCO2App.WhoseFlux = Earlier(4) : varsCO2App.WhichWSUnits = Earlier(5)
         CO2calcMain.Initiate()
-        SaveSetting("MyApp", "Preferences", "WhichKs", CStr(Val(varsCO2App.WhichKs)))
-        SaveSetting("MyApp", "Preferences", "WhichKSO4", CStr(Val(varsCO2App.WhoseKSO4)))
-        SaveSetting("MyApp", "Preferences", "pHScale", CStr(Val(varsCO2App.pHScale)))
-        SaveSetting("MyApp", "Preferences", "WhickB", CStr(Val(varsCO2App.whichB)))
-        SaveSetting("MyApp", "Preferences", "WhoseFlux", CStr(Val(varsCO2App.WhoseFlux)))
-        SaveSetting("MyApp", "Preferences", "WhichWSUnits", CStr(Val(varsCO2App.WhichWSUnits)))
+        SaveSetting("MyApp", "Preferences", "WhichKs", CStr(varsCO2App.WhichKs))
+        SaveSetting("MyApp", "Preferences", "WhichKSO4", CStr(varsCO2App.WhoseKSO4))
+        SaveSetting("MyApp", "Preferences", "pHScale", CStr(varsCO2App.pHScale))
+        SaveSetting("MyApp", "Preferences", "WhickB", CStr(varsCO2App.whichB))
+        SaveSetting("MyApp", "Preferences", "WhoseFlux", CStr(varsCO2App.WhoseFlux))
+        SaveSetting("MyApp", "Preferences", "WhichWSUnits", CStr(varsCO2App.WhichWSUnits))
 
         DialogResult = DialogResult.Cancel
         Me.Close()
@@ -108,9 +108,7 @@ Public Class dlgPreferences
             MsgBox("Not available for selected pHScale" + vbCrLf + "Select different pHScale...", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Not valid selection")
         Else
             'update label text on CO2calcMain
-            Dim Selection As Object
-            Selection = Kcombo.SelectedItem
-            CO2calcMain.lblConstants.Text = Selection.ToString()
+            CO2calcMain.lblConstants.Text = Kcombo.SelectedItem.ToString()
 
             ' set the module's varsCO2App.WhichKs to current selection
             varsCO2App.WhichKs = Kcombo.SelectedIndex + 1
@@ -121,9 +119,7 @@ Public Class dlgPreferences
 
     Private Sub KHSO4combo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles KHSO4combo.SelectedIndexChanged
         If Initialize = True Then Exit Sub
-        Dim Selection As Object
-        Selection = KHSO4combo.SelectedItem
-        CO2calcMain.lblKHSO4.Text = Selection.ToString()
+        CO2calcMain.lblKHSO4.Text = KHSO4combo.SelectedItem.ToString()
         varsCO2App.WhoseKSO4 = KHSO4combo.SelectedIndex + 1
     End Sub
 
@@ -141,9 +137,7 @@ Public Class dlgPreferences
             MsgBox("Not available for selected K1/K2" + vbCrLf + "Select different K1/K2...", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Not valid selection")
         Else
             'update label text on CO2calcMain 
-            Dim Selection As Object
-            Selection = pHcombo.SelectedItem
-            CO2calcMain.lblpHScale.Text = Selection.ToString()
+            CO2calcMain.lblpHScale.Text = pHcombo.SelectedItem.ToString()
             ' set the module's varsCO2App.pHScale to current selection
             varsCO2App.pHScale = pHcombo.SelectedIndex + 1
         End If
@@ -152,9 +146,7 @@ Public Class dlgPreferences
     Private Sub Fluxcombo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fluxcombo.SelectedIndexChanged
         If Initialize = True Then Exit Sub
         'update label text on CO2calcMain
-        Dim Selection As Object
-        Selection = Fluxcombo.SelectedItem
-        CO2calcMain.lblFlux.Text = Selection.ToString()
+        CO2calcMain.lblFlux.Text = Fluxcombo.SelectedItem.ToString()
 
         ' set the module's varsCO2App.WhoseFlux to current selection
         varsCO2App.WhoseFlux = Fluxcombo.SelectedIndex + 1
@@ -164,9 +156,7 @@ Public Class dlgPreferences
     Private Sub WSUnitscombo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WSUnitscombo.SelectedIndexChanged
         If Initialize = True Then Exit Sub
         'update label text on CO2calcMain
-        Dim Selection As Object
-        Selection = WSUnitscombo.SelectedItem
-        CO2calcMain.lblWSUnits.Text = Selection.ToString()
+        CO2calcMain.lblWSUnits.Text = WSUnitscombo.SelectedItem.ToString()
 
         ' set the module's varsCO2App.WhichWSUnits to current selection
         varsCO2App.WhichWSUnits = WSUnitscombo.SelectedIndex + 1
@@ -194,9 +184,7 @@ Public Class dlgPreferences
     Private Sub BoronCombo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoronCombo.SelectedIndexChanged
         If Initialize = True Then Exit Sub
         'update label text on CO2calcMain
-        Dim Selection As Object
-        Selection = BoronCombo.SelectedItem
-        CO2calcMain.lblBoron.Text = Selection.ToString()
+        CO2calcMain.lblBoron.Text = BoronCombo.SelectedItem.ToString()
 
         ' set the module's varsCO2App.whichB to current selection
         varsCO2App.whichB = BoronCombo.SelectedIndex + 1

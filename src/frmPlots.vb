@@ -56,12 +56,10 @@ Partial Public Class frmPlots
 
             values = Split(sdatarow, ",")
 
-            Dim filelinecount As New System.IO.FileInfo(PlotFileName)
-            Dim flen As Long = filelinecount.Length
             ' The row capacity is estimated at one row per 400 bytes of file size. A 40,000-byte
             ' file gives nlines = 100, so there is room for rows 0 to 100. A file with more data
             ' rows, such as one of shorter rows, doubles the room when it is full.
-            Dim nlines As Long = flen / 400
+            Dim nlines As Long = New System.IO.FileInfo(PlotFileName).Length / 400
             ReDim CO2CalcData(43, nlines)
 
             Do While fstream.Peek <> -1
@@ -112,7 +110,7 @@ Partial Public Class frmPlots
         Try
 
             ' In VB these arrays get nrec + 1 elements, one per record.
-            Dim yvalue, xvalue(nrec), yvalues(nrec), ymin, ymax, xmin, xmax As Double
+            Dim xvalue(nrec), yvalues(nrec), ymin, ymax, xmin, xmax As Double
             Dim nrec2 As Int64
             Dim LBchecked As Int16
             ' The sentinels sit outside typical values, so the first record replaces them.
@@ -123,7 +121,6 @@ Partial Public Class frmPlots
             For nrec2 = 0 To nrec
                 For LBchecked = 0 To 43
                     If LBchecked = LB1Item Then
-                        yvalue = CO2CalcData(LBchecked, nrec2)
                         xvalue(nrec2) = CO2CalcData(LBchecked, nrec2)
                         If xvalue(nrec2) < xmin Then xmin = xvalue(nrec2)
                         If xvalue(nrec2) > xmax Then xmax = xvalue(nrec2)
@@ -243,7 +240,7 @@ Partial Public Class frmPlots
             PlotFileName = .FileName
         End With
         If ReadPlotData() = True Then
-            TSSFileName.Text = "File: " & "" & PlotFileName
+            TSSFileName.Text = "File: " & PlotFileName
             plotDataButton.Enabled = True
         End If
 
@@ -264,14 +261,13 @@ Partial Public Class frmPlots
 
             ' Unlike the button handler, this keeps the current axis ranges and does not call
             ' ClearData.
-            Dim yvalue, xvalue(nrec), yvalues(nrec) As Double
+            Dim xvalue(nrec), yvalues(nrec) As Double
             Dim nrec2 As Int64
             Dim LBchecked As Int16
 
             For nrec2 = 0 To nrec
                 For LBchecked = 0 To 43
                     If LBchecked = LB1Item Then
-                        yvalue = CO2CalcData(LBchecked, nrec2)
                         xvalue(nrec2) = CO2CalcData(LBchecked, nrec2)
                     End If
                     If LBchecked = LB2Item Then
@@ -385,11 +381,8 @@ Partial Public Class frmPlots
 
     ' return the print page event handler to respond to the printing events.
     Private Function GetPrintPageEventHandler() As System.Drawing.Printing.PrintPageEventHandler
-        Dim handler As System.Drawing.Printing.PrintPageEventHandler = AddressOf PrintPageEntireGraph
-        ' The second assignment replaces the first, so printing draws the axes and the plot
-        ' separately through PrintPageOnlySineWave.
-        handler = AddressOf PrintPageOnlySineWave
-        Return handler
+        ' Printing draws the axes and the plot separately.
+        Return AddressOf PrintPageOnlySineWave
     End Function
 
     ' The Help menu does what the main window's Help menu does.

@@ -256,7 +256,6 @@ Module modShapeWrite
         Dim RecNum As Integer
         Dim ShpRecLen As Integer
         Dim RecLen As Short
-        Dim SrcFileRoot As String
         Dim ShpFile As String
         Dim XMin As Double
         Dim XMax As Double
@@ -273,7 +272,6 @@ Module modShapeWrite
             XMax = 9999999999.0#
             YMin = -9999999999.0#
             YMax = 9999999999.0#
-            SrcFileRoot = Trim(Left(ParseFile(fName, 3), 8))
             ShpFile = ParseFile(fName, 1) & Prefix & ParseFile(fName, 3)
             ' Binary mode does not truncate an existing file, so each is emptied first (see
             ' WriteDBFOpen): no records of a longer earlier file remain after the new ones.
@@ -402,8 +400,6 @@ Module modShapeWrite
     '' 
     Public Function WriteShpxHeader(ByRef lunShp As Short, ByRef ShpFileLen As Integer, ByRef XMin As Double, ByRef XMax As Double, ByRef YMin As Double, ByRef YMax As Double, ByRef ZMin As Double, ByRef ZMax As Double) As Boolean
         Dim ShpHeader As ShapefileHeader
-        Dim mMin As Double
-        Dim mMax As Double
 
         Try
             ' The file code and file length are written big-endian through LittleBig. The version,
@@ -425,10 +421,8 @@ Module modShapeWrite
             ShpHeader.ZMin = ZMin
             ShpHeader.ZMax = ZMax
             ' The M bounds are zero because point records carry no measure.
-            mMin = 0
-            mMax = 0
-            ShpHeader.mMin = mMin
-            ShpHeader.mMax = mMax
+            ShpHeader.mMin = 0
+            ShpHeader.mMax = 0
             FilePut(lunShp, ShpHeader, 1)
         Catch
             WriteShpxHeader = False
@@ -479,7 +473,6 @@ Module modShapeWrite
     End Function
     Public Function WriteDBFHeader(ByRef lunDBF As Short, ByRef DBHeader As DBFHeader) As Boolean
         Dim bString As Byte()
-        Dim bChar As Byte
         Dim bInt As Short
 
         Try
@@ -494,12 +487,9 @@ Module modShapeWrite
             FilePut(lunDBF, CByte(3), 1)
             ' The date of the last update takes three bytes, with the year counted from 1900.
             FilePut(lunDBF, CByte(Year(Today()) - 1900), -1)
-            bChar = CByte(Year(Today()) - 1900)
             FilePut(lunDBF, CByte(Month(Today())), -1)
-            bChar = CByte(Month(Today()))
 
             FilePut(lunDBF, CByte(DateAndTime.Day(Today())), -1)
-            bChar = CByte(DateAndTime.Day(Today()))
             ' An Integer 0 fills the 4-byte record count for now. WriteDBFClose writes the real
             ' count once it is known.
             FilePut(lunDBF, 0, -1)
