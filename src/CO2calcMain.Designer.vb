@@ -8,7 +8,7 @@ Partial Class CO2calcMain
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CO2calcMain))
-        Me.hpAdvanceCHM = New System.Windows.Forms.HelpProvider
+        Me.hpAdvancedCHM = New System.Windows.Forms.HelpProvider
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.txtvarinpr4 = New System.Windows.Forms.TextBox
         Me.Label8 = New System.Windows.Forms.Label

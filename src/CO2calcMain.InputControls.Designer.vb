@@ -1,7 +1,6 @@
 Partial Class CO2calcMain
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents hpAdvancedCHM As System.Windows.Forms.HelpProvider
     Friend WithEvents SaveFileDlg As System.Windows.Forms.SaveFileDialog
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator

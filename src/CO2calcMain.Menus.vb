@@ -407,7 +407,7 @@ ParseExportOptionsErr:
             'Create new GE file
             '... and zip up...
             Dim inFile As String = ""
-            Dim hellotest As Integer
+            Dim SampleID As Integer
             Dim cdf As OpenFileDialog = CDFormatOpen
             cdf.Title = "CO2calc Processed File"
             cdf.Filter = "Text File (*.txt)|*.txt|All Files (*.*)|*.*"
@@ -448,7 +448,7 @@ ParseExportOptionsErr:
             KMLHead(ProjNumO)
             While Not EOF(ProjNumI)
                 'get a line into a string
-                Input(ProjNumI, hellotest)
+                Input(ProjNumI, SampleID)
                 Input(ProjNumI, SampName)
                 Input(ProjNumI, SampTime)
                 Input(ProjNumI, SampDate)

@@ -21,7 +21,7 @@ Partial Friend Class CO2calcMain
     Public WithEvents cmdCancel As System.Windows.Forms.Button
     Public comm As New CommManager
     'It is required by the Component Designer
-    Public WithEvents hpAdvanceCHM As System.Windows.Forms.HelpProvider
+    Public WithEvents hpAdvancedCHM As System.Windows.Forms.HelpProvider
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()

@@ -18,7 +18,7 @@ Partial Friend Class CO2calcMain
         Dim Frecno As Long = -1
         Dim CenterY As Double, CenterX As Double, Xmax As Double, Xmin As Double, Ymin As Double, Ymax As Double
         Dim Counter1 As Short, counter As Short
-        Dim MyBox As Short, NRec As Integer, SampleRecs As varsCO2App.DBFField(), outTXT As Short
+        Dim FieldIndex As Short, NRec As Integer, SampleRecs As varsCO2App.DBFField(), outTXT As Short
         Dim SampNum As Integer
         ' Open shapefile header record types.
         Dim SampHeadRec As New varsCO2App.DBFHeader
@@ -88,22 +88,22 @@ Partial Friend Class CO2calcMain
                 Try
                     ' The field index restarts at 0 for every row, so each sample overwrites the
                     ' same 46 slots.
-                    MyBox = 0
+                    FieldIndex = 0
                     ' Read out of the text file - start with SampleNum
                     Input(outTXT, SampNum)
-                    SampleRecs(MyBox).Value = SampNum
+                    SampleRecs(FieldIndex).Value = SampNum
                     ' Read into SampName
                     Input(outTXT, varsCO2App.SampName)
-                    MyBox = MyBox + 1
-                    SampleRecs(MyBox).Value = varsCO2App.SampName
+                    FieldIndex = FieldIndex + 1
+                    SampleRecs(FieldIndex).Value = varsCO2App.SampName
                     ' Read into time
                     Input(outTXT, varsCO2App.SampTime)
-                    MyBox = MyBox + 1
-                    SampleRecs(MyBox).Value = varsCO2App.SampTime
+                    FieldIndex = FieldIndex + 1
+                    SampleRecs(FieldIndex).Value = varsCO2App.SampTime
                     ' Read into sample date
                     Input(outTXT, varsCO2App.SampDate)
-                    MyBox = MyBox + 1
-                    SampleRecs(MyBox).Value = varsCO2App.SampDate
+                    FieldIndex = FieldIndex + 1
+                    SampleRecs(FieldIndex).Value = varsCO2App.SampDate
                     ' Latitude and longitude are not stored as DBF fields. They only feed the
                     ' point geometry and the bounding box.
                     Input(outTXT, varsCO2App.SampLat)
@@ -115,23 +115,23 @@ Partial Friend Class CO2calcMain
                     ' read in the entire variable list
                     For counter = 1 To 37
                         Input(outTXT, varsCO2App.DataC(counter))
-                        MyBox = MyBox + 1
-                        SampleRecs(MyBox).Value = varsCO2App.DataC(counter)
+                        FieldIndex = FieldIndex + 1
+                        SampleRecs(FieldIndex).Value = varsCO2App.DataC(counter)
                     Next counter
                     ' Now deal with the other files written from the
                     '   regional parameters and flux calculations
                     Input(outTXT, varsCO2App.CO2FluxParams.pCO2Air)
-                    MyBox = MyBox + 1
-                    SampleRecs(MyBox).Value = varsCO2App.CO2FluxParams.pCO2Air
+                    FieldIndex = FieldIndex + 1
+                    SampleRecs(FieldIndex).Value = varsCO2App.CO2FluxParams.pCO2Air
                     Input(outTXT, varsCO2App.CO2FluxParams.Windspeed)
-                    MyBox = MyBox + 1
-                    SampleRecs(MyBox).Value = varsCO2App.CO2FluxParams.Windspeed
+                    FieldIndex = FieldIndex + 1
+                    SampleRecs(FieldIndex).Value = varsCO2App.CO2FluxParams.Windspeed
                     Input(outTXT, varsCO2App.CO2FluxParams.CO2FluxInput)
-                    MyBox = MyBox + 1
-                    SampleRecs(MyBox).Value = varsCO2App.CO2FluxParams.CO2FluxInput
+                    FieldIndex = FieldIndex + 1
+                    SampleRecs(FieldIndex).Value = varsCO2App.CO2FluxParams.CO2FluxInput
                     Input(outTXT, varsCO2App.CO2FluxParams.CO2FluxOutput)
-                    MyBox = MyBox + 1
-                    SampleRecs(MyBox).Value = varsCO2App.CO2FluxParams.CO2FluxOutput
+                    FieldIndex = FieldIndex + 1
+                    SampleRecs(FieldIndex).Value = varsCO2App.CO2FluxParams.CO2FluxOutput
                     ' Read in 5 items (the CO2 Constants stuff directly from legacy program file)
                     For counter = 1 To 5
                         Input(outTXT, DummyV)
@@ -139,10 +139,10 @@ Partial Friend Class CO2calcMain
                     ' Get the comment section, set comment in samplenumstruct.comments
                     ' to first 10 characters of comment for linkage w/ DBF file
                     Input(outTXT, varsCO2App.SampComment)
-                    MyBox = MyBox + 1
+                    FieldIndex = FieldIndex + 1
                     ' The comment is cut to 10 characters for the DBF field. Shorter comments are
                     ' kept whole.
-                    SampleRecs(MyBox).Value = Microsoft.VisualBasic.Left(varsCO2App.SampComment, 10)
+                    SampleRecs(FieldIndex).Value = Microsoft.VisualBasic.Left(varsCO2App.SampComment, 10)
                     ' Write out the shapefile info...
                     ' The way the code is written I need to move the lat/lon numbers into the
                     ' right place in the shapehead arrays so that whoever is reading or looking
@@ -207,8 +207,8 @@ Partial Friend Class CO2calcMain
     Private Sub chkRecord_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRecord.CheckedChanged
         If chkRecord.Checked Then
             FormFileIn = ""
-            Dim openDlg As New SaveFileDialog
-            With openDlg
+            Dim saveDlg As New SaveFileDialog
+            With saveDlg
                 .AddExtension = True
                 .Title = "Output CO2calc File"
                 .DefaultExt = "txt"
@@ -275,8 +275,8 @@ Partial Friend Class CO2calcMain
     ' file for the batch process.  The name gets dumped into a string at the top
     ' of the module
     Private Sub cmdBFileOut_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBFileOut.Click
-        Dim openDlg As New SaveFileDialog
-        With openDlg
+        Dim saveDlg As New SaveFileDialog
+        With saveDlg
             .AddExtension = True
             .Title = "Output CO2calc File"
             .DefaultExt = "txt"
@@ -304,8 +304,8 @@ Partial Friend Class CO2calcMain
     End Sub
 
     Private Sub mnu5Plots_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu5Plots.Click
-        Dim datasets As New frmPlots()
-        datasets.Show()
+        Dim PlotWindow As New frmPlots()
+        PlotWindow.Show()
     End Sub
 
 

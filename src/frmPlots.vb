@@ -181,7 +181,7 @@ Partial Public Class frmPlots
 
     End Function
 
-    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPlots_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim fields() As String = {"Sample", "Lat", "Lon", "Salinity", "temp in", "Pressure in", "Total P", "Total Si", "TA", "TCO2", "pH", "fCO2", "pCO2", "HCO3 in", "CO3 in", "CO2 in", "B Alk in", "OH in", "P Alk in", "Si Alk in", "Revelle in", "Ω Ca in ", "Ω Ar in", "xCO2 in", "temp adj", "Pressure adj", "pH adj", "fCO2 adj", "pCO2 adj", "HCO3 adj", "CO3 adj", "CO2 adj", "B Alk adj", "OH adj", "P Alk adj", "Si Alk adj", "Revelle adj", "Ω Ca adj ", "Ω Ar adj", "xCO2 adj", "pCO2 air", "Windspeed", "CO2 Flux in", "CO2 Flux adj"}
         Dim i As Int16
@@ -291,7 +291,7 @@ Partial Public Class frmPlots
 
 
 
-    Private Sub PrintPageOnlySineWave(ByVal sender As Object, ByVal e As PrintPageEventArgs)
+    Private Sub PrintPageWithAxes(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         Dim graphics As System.Drawing.Graphics = e.Graphics
         Dim graphBounds, xAxisBounds, yAxisBounds As Rectangle
 
@@ -382,7 +382,7 @@ Partial Public Class frmPlots
     ' return the print page event handler to respond to the printing events.
     Private Function GetPrintPageEventHandler() As System.Drawing.Printing.PrintPageEventHandler
         ' Printing draws the axes and the plot separately.
-        Return AddressOf PrintPageOnlySineWave
+        Return AddressOf PrintPageWithAxes
     End Function
 
     ' The Help menu does what the main window's Help menu does.
