@@ -408,14 +408,12 @@ ParseExportOptionsErr:
             '... and zip up...
             Dim inFile As String = ""
             Dim SampleID As Integer
-            Dim cdf As OpenFileDialog = CDFormatOpen
-            cdf.Title = "CO2calc Processed File"
-            cdf.Filter = "Text File (*.txt)|*.txt|All Files (*.*)|*.*"
-            cdf.FilterIndex = 1
+            CDFormatOpen.Title = "CO2calc Processed File"
+            CDFormatOpen.Filter = "Text File (*.txt)|*.txt|All Files (*.*)|*.*"
+            CDFormatOpen.FilterIndex = 1
             ' A cancelled dialog keeps the name chosen before, so the result is checked.
-            If cdf.ShowDialog() <> DialogResult.OK Then Exit Sub
-            inFile = cdf.FileName
-            cdf = Nothing
+            If CDFormatOpen.ShowDialog() <> DialogResult.OK Then Exit Sub
+            inFile = CDFormatOpen.FileName
             If inFile = "" Then Exit Sub
             ' The output number is taken after this file is opened, so FreeFile returns a
             ' different number at that point.
@@ -423,16 +421,14 @@ ParseExportOptionsErr:
             FileOpen(ProjNumI, inFile, OpenMode.Input)
             Dim OutFileName As String = ParseFile(inFile, 1) & ParseFile(inFile, 3) & ".kmz"
 
-            Dim SFD As SaveFileDialog = SaveFileDlg
-            SFD.Title = "Google Earth (KMZ) File"
-            SFD.Filter = "KMZ File (*.kmz)|*.kmz"
-            SFD.FileName = OutFileName
-            If SFD.ShowDialog() <> DialogResult.OK Then
+            SaveFileDlg.Title = "Google Earth (KMZ) File"
+            SaveFileDlg.Filter = "KMZ File (*.kmz)|*.kmz"
+            SaveFileDlg.FileName = OutFileName
+            If SaveFileDlg.ShowDialog() <> DialogResult.OK Then
                 FileClose(ProjNumI)
                 Exit Sub
             End If
-            Dim KMZFileName As String = SFD.FileName
-            SFD = Nothing
+            Dim KMZFileName As String = SaveFileDlg.FileName
 
             ProjNumO = FreeFile()
             ' The placemark file is always named doc.kml, in the folder of the KMZ file picked in
